@@ -1,0 +1,301 @@
+Imports System.IO
+
+Public Class FluidsDBForm
+    Private Sub FluidsDBForm_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        Try
+            Me.MdiParent = SoftwareMainForm
+
+            ListBox2.Items.Clear()
+            Dim dir As New DirectoryInfo(Application.StartupPath & "\UserDB\Fluids\")
+            Dim file As FileInfo
+            Dim filestring As String = (Application.StartupPath & "\UserDB\Fluids\")
+            ' The list shows every *.fluid file in the folder. If the folder is missing, the
+            ' exception also skips the unit selection below, and the unit labels stay "-".
+            Dim Files As FileInfo() = dir.GetFiles("*.fluid")
+            For Each file In Files
+                ListBox2.Items.Add(file.Name)
+            Next
+            ' Checking a radio button runs its handler, which fills the unit labels and the
+            ' temperature list.
+            If SIUnits = True Then SIRadioButton2.Checked = True
+            If USUnits = True Then USRadioButton1.Checked = True
+        Catch ex As Exception
+            'do nothing
+        End Try
+
+    End Sub
+
+    Private Sub CloseButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CloseButton.Click
+        On Error Resume Next
+        Me.Close()
+    End Sub
+
+    Private Sub SIRadioButton2_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SIRadioButton2.CheckedChanged
+        Try
+            SIUnits = True
+            USUnits = False
+            MyUnits()
+
+            ' SI offers 'C and 'K, while US offers only 'F.
+            TemperatureComboBox.Items.Clear()
+
+
+            TemperatureComboBox.Text = "'C"
+            TemperatureComboBox.Items.Add("'C")
+            TemperatureComboBox.Items.Add("'K")
+
+            SpecificHeatUnitLabel.Text = MyUnitsModule.CpUnit
+            ViscocityUnitLabel.Text = MyUnitsModule.ViscosityUnit
+            DensityUnitLabel.Text = MyUnitsModule.DensityUnit
+            FoulingFactorUnitLabel.Text = MyUnitsModule.FoulingFactorUnit
+            ThermalConductivityUnitLabel.Text = MyUnitsModule.ThermalConductivityUnit
+            ViscocityWallUnitLabel.Text = MyUnitsModule.ViscosityUnit
+
+            massflowrateunitLabel.Text = MyUnitsModule.MassFlowUnit
+            LatentHtUnitLabel.Text = MyUnitsModule.EnthalpyUnit
+
+        Catch ex As Exception
+            'Do nothing
+        End Try
+    End Sub
+
+    Private Sub USRadioButton1_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles USRadioButton1.CheckedChanged
+        Try
+            SIUnits = False
+            USUnits = True
+            MyUnits()
+
+            TemperatureComboBox.Items.Clear()
+
+
+            TemperatureComboBox.Text = "'F"
+            TemperatureComboBox.Items.Add("'F")
+
+            SpecificHeatUnitLabel.Text = MyUnitsModule.CpUnit
+            ViscocityUnitLabel.Text = MyUnitsModule.ViscosityUnit
+            DensityUnitLabel.Text = MyUnitsModule.DensityUnit
+            FoulingFactorUnitLabel.Text = MyUnitsModule.FoulingFactorUnit
+            ThermalConductivityUnitLabel.Text = MyUnitsModule.ThermalConductivityUnit
+            ViscocityWallUnitLabel.Text = MyUnitsModule.ViscosityUnit
+
+            massflowrateunitLabel.Text = MyUnitsModule.MassFlowUnit
+            LatentHtUnitLabel.Text = MyUnitsModule.EnthalpyUnit
+
+        Catch ex As Exception
+            'Do nothing
+        End Try
+    End Sub
+
+    ''' <summary>
+    ''' Saves the fields as &lt;ID&gt;.fluid in UserDB\Fluids under the startup folder, so the ID is
+    ''' both the record key and the file name.
+    ''' </summary>
+    Private Sub AddButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles AddButton.Click
+        On Error Resume Next
+        Dim id As StreamWriter
+        Dim path As String
+        Dim path_begin As String = (Application.StartupPath & "\UserDB\Fluids\")
+        Dim path_end As String = Nothing
+
+        path_end = ".fluid"
+        path = path_begin & IDtxtFields.Text & path_end
+
+        If IDtxtFields.Text = Nothing Or IDtxtFields.Text = "" Then
+            MsgBox("Please enter a file name under ID", 16, "Error")
+            Return
+        Else
+
+            ' Yes falls through to CreateText, which truncates the existing file and rewrites it.
+            If System.IO.File.Exists(path) Then
+                If MsgBox("This File identifier exist, do you want to overwrite it?", _
+                          MsgBoxStyle.YesNo + MsgBoxStyle.Question, "Duplicate ID") _
+                          = MsgBoxResult.Yes Then
+                Else
+                    Return
+                End If
+            End If
+
+            id = System.IO.File.CreateText(path)
+
+            ' The line order written here must match the read order in
+            ' ListBox2_SelectedIndexChanged, sixteen lines in all. Booleans are written as "True"
+            ' or "False", and the reader tests for "True".
+            id.WriteLine(IDtxtFields.Text)
+            id.WriteLine(SIRadioButton2.Checked)
+            id.WriteLine(USRadioButton1.Checked)
+
+            id.WriteLine(InletTemptxtFields.Text)
+            id.WriteLine(SpecificHeattxtFields.Text)
+            id.WriteLine(ViscocitytxtFields.Text)
+            id.WriteLine(DensitytxtFields.Text)
+            id.WriteLine(FoulingFactortxtFields.Text)
+            id.WriteLine(NametxtFields.Text)
+            id.WriteLine(OutletTemptxtFields.Text)
+            id.WriteLine(ThermalConductivitytxtFields.Text)
+            id.WriteLine(ViscocityWalltxtFields.Text)
+            id.WriteLine(PrandtlNotxtFields.Text)
+
+            id.WriteLine(MassFlowRateTextBox.Text)
+            id.WriteLine(LatentHtTextBox.Text)
+
+            ' The temperature unit goes last so that the reader sets it after the unit radio
+            ' buttons.
+            id.WriteLine(TemperatureComboBox.Text)
+
+            id.Close()
+
+
+            'refresh ListBox2
+            ListBox2.Items.Clear()
+            Dim dir As New DirectoryInfo(Application.StartupPath & "\UserDB\Fluids\")
+            Dim file As FileInfo
+            Dim filestring As String = (Application.StartupPath & "\UserDB\Fluids\")
+            Dim Files As FileInfo() = dir.GetFiles("*.fluid")
+            For Each file In Files
+                ListBox2.Items.Add(file.Name)
+            Next
+
+            ' Clearing the ID means the next Add needs an ID typed again, so a record is not
+            ' overwritten by accident.
+            IDtxtFields.Clear()
+        End If
+    End Sub
+
+    Private Sub DeleteButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles DeleteButton.Click
+        Try
+            If ListBox2.SelectedIndex = -1 Then
+                MsgBox("Please select a Tube ID to delete", 16, "Error")
+                Return
+            Else
+                Dim strSelectedRecord As String
+                strSelectedRecord = ListBox2.SelectedItem
+
+                If MsgBox("Are you sure you want to delete the selected ID?", _
+                         MsgBoxStyle.Question + MsgBoxStyle.YesNo) _
+                         = MsgBoxResult.Yes Then
+                    ' The list holds bare file names, so the full path is built again from the
+                    ' same folder.
+                    System.IO.File.Delete((Application.StartupPath & "\UserDB\Fluids\" & strSelectedRecord))
+
+                    'refresh ListBox2
+                    ListBox2.Items.Clear()
+                    Dim dir As New DirectoryInfo(Application.StartupPath & "\UserDB\Fluids\")
+                    Dim file As FileInfo
+                    Dim filestring As String = (Application.StartupPath & "\UserDB\Fluids\")
+                    Dim Files As FileInfo() = dir.GetFiles("*.fluid")
+                    For Each file In Files
+                        ListBox2.Items.Add(file.Name)
+                    Next
+                Else
+                    Return
+                End If
+            End If
+        Catch ex As Exception
+            ' do nothing
+        End Try
+    End Sub
+
+    ''' <summary>
+    ''' Leaves the unit buttons and the temperature unit as they are.
+    ''' </summary>
+    Private Sub ClearButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ClearButton.Click
+        On Error Resume Next
+        IDtxtFields.Clear()
+        InletTemptxtFields.Clear()
+        SpecificHeattxtFields.Clear()
+        ViscocitytxtFields.Clear()
+        DensitytxtFields.Clear()
+        FoulingFactortxtFields.Clear()
+        NametxtFields.Clear()
+        OutletTemptxtFields.Clear()
+        ThermalConductivitytxtFields.Clear()
+        ViscocityWalltxtFields.Clear()
+        PrandtlNotxtFields.Clear()
+        MassFlowRateTextBox.Clear()
+        LatentHtTextBox.Clear()
+
+    End Sub
+
+
+    Private Sub SearchButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SearchButton.Click
+        On Error Resume Next
+        'deselect any file in listbox2
+        With ListBox2
+            ' Deselecting first means a search with no match leaves nothing selected.
+            .SelectedIndex = -1
+
+            If TextBox1.Text <> "" Then
+                'start searching
+                Dim strItem As String
+                For Each strItem In .Items
+                    ' List items keep their ".fluid" extension, so the typed ID gets it added. The
+                    ' match is exact and ignores case.
+                    If strItem.ToLower = TextBox1.Text.ToLower & ".fluid" Then
+                        ' Selecting the item raises SelectedIndexChanged, which loads that record
+                        ' into the fields.
+                        .SelectedItem = strItem
+                        Exit Sub
+                    End If
+                Next
+            Else
+                ' Do nothing
+            End If
+
+
+        End With
+    End Sub
+
+    Private Sub ListBox2_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ListBox2.SelectedIndexChanged
+        On Error Resume Next
+        Dim value As StreamReader
+        Dim path_begin As String = Application.StartupPath
+        Dim path_middle As String = ListBox2.SelectedItem
+        value = File.OpenText(path_begin + "\UserDB\Fluids\" + path_middle)
+
+
+        Dim tempoune As String
+        Dim temptwo As String
+
+        ' Reads one record only, because of Exit While. An empty file leaves every field as it
+        ' was.
+        While (value.Peek <> -1)
+
+            IDtxtFields.Text = value.ReadLine
+            tempoune = value.ReadLine
+            ' Checking a radio button runs its CheckedChanged handler, which sets the global unit
+            ' flags and resets the unit labels and the temperature list.
+            If tempoune = "True" Then : SIRadioButton2.Checked = True
+                USRadioButton1.Checked = False
+            End If
+            temptwo = value.ReadLine
+            If temptwo = "True" Then : SIRadioButton2.Checked = False
+                USRadioButton1.Checked = True
+            End If
+            InletTemptxtFields.Text = value.ReadLine
+            SpecificHeattxtFields.Text = value.ReadLine
+            ViscocitytxtFields.Text = value.ReadLine
+            DensitytxtFields.Text = value.ReadLine
+            FoulingFactortxtFields.Text = value.ReadLine
+            NametxtFields.Text = value.ReadLine
+            OutletTemptxtFields.Text = value.ReadLine
+            ThermalConductivitytxtFields.Text = value.ReadLine
+            ViscocityWalltxtFields.Text = value.ReadLine
+            PrandtlNotxtFields.Text = value.ReadLine
+            MassFlowRateTextBox.Text = value.ReadLine
+            LatentHtTextBox.Text = value.ReadLine
+            ' This must come after the radio buttons are set, because their handlers clear the
+            ' list and set a default unit. In a DropDownList, the text only takes if it matches an
+            ' item: 'C or 'K in SI, 'F in US.
+            TemperatureComboBox.Text = value.ReadLine
+            Exit While
+        End While
+
+        value.Close()
+
+    End Sub
+
+    Private Sub LoadModeButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles LoadModeButton.Click
+        On Error Resume Next
+        MsgBox("This feature is disablled in DEMO MODE", MsgBoxStyle.Information, "DEMO VERSION LIMITATION")
+    End Sub
+End Class

@@ -1,0 +1,4 @@
+Partial Class InputForm
+    Inherits System.Windows.Forms.Form
+
+End Class
