@@ -142,7 +142,7 @@ Partial Public Class InputForm
     ''' <summary>
     ''' Returns no value. Resume Next lets the remaining labels update if one assignment fails.
     ''' </summary>
-    Private Function SetFormUnits()
+    Friend Function SetFormUnits()
         On Error Resume Next
         MassFlowUnitLabel.Text = MassFlowUnit
         InletTempUnitLabel.Text = TemperatureUnit
