@@ -157,7 +157,7 @@ Public Class DrawingSummary
 
                                         If s_Hoz4_PictureBox.Visible Then
 
-                                            e.Graphics.DrawImage(My.Resources.hoz_2, _
+                                            e.Graphics.DrawImage(My.Resources.hoz_4, _
                              180, _
                              550)
 

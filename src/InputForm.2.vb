@@ -8,7 +8,7 @@ Partial Public Class InputForm
     ''' <summary>
     ''' Loads the unit choice and the correlation grids. Any error ends the load silently.
     ''' </summary>
-    Private Sub InputForm_Load(sender As System.Object, e As System.EventArgs)
+    Private Sub InputForm_Load(sender As System.Object, e As System.EventArgs) Handles MyBase.Load
         Try
 
             ' Shows this form inside the main MDI window.

@@ -202,14 +202,15 @@ Public Class SoftwareMainForm
                 Dim dialog As String = "\settings.dat"
                 objReader = File.OpenText(g & "\" & dialog)
 
-                ' Each pass reads five lines, so directory ends up as the third line of the last
-                ' five-line block. A file shorter than that leaves directory unset.
+                ' Each pass reads the six lines SettingsForm writes (SI, US, DegreesC, path, 32-bit,
+                ' 64-bit), so directory ends up as the path line of the last block.
                 Do While objReader.Peek <> -1
                     title1 = objReader.ReadLine()
                     title2 = objReader.ReadLine()
-                    directory = objReader.ReadLine()
                     title3 = objReader.ReadLine()
+                    directory = objReader.ReadLine()
                     title4 = objReader.ReadLine()
+                    objReader.ReadLine()
                 Loop
                 objReader.Close()
                 ' Any failure to read or launch the location drops into the catch, which opens the
