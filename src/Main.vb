@@ -162,8 +162,8 @@ Public Class Main
                 If HelicalCoilHex.SimsForm.Visible = False Then
                     HelicalCoilHex.SimsForm.Visible = True
                     HelicalCoilHex.SimsForm.CasesListBox.Items.Clear()
-                    HelicalCoilHex.SimsForm.CasesListBox.Items.Add("With core Tube")
-                    HelicalCoilHex.SimsForm.CasesListBox.Items.Add("No core Tube")
+                    HelicalCoilHex.SimsForm.CasesListBox.Items.Add("With core tube")
+                    HelicalCoilHex.SimsForm.CasesListBox.Items.Add("No core tube")
                     Dim SeletedItemNoCore As String = Application.StartupPath & "\ex5\No core tube"
                     Dim SeletedItemWithCore As String = Application.StartupPath & "\ex5\With core tube"
                     Dim CurrentNoCore As String = Application.StartupPath & "\Sims\No core tube"
@@ -174,8 +174,8 @@ Public Class Main
                     My.Computer.FileSystem.CopyFile(SeletedItemWithCore, CurrentWithCore)
                 Else
                     HelicalCoilHex.SimsForm.CasesListBox.Items.Clear()
-                    HelicalCoilHex.SimsForm.CasesListBox.Items.Add("With core Tube")
-                    HelicalCoilHex.SimsForm.CasesListBox.Items.Add("No core Tube")
+                    HelicalCoilHex.SimsForm.CasesListBox.Items.Add("With core tube")
+                    HelicalCoilHex.SimsForm.CasesListBox.Items.Add("No core tube")
                     Dim SeletedItemNoCore As String = Application.StartupPath & "\ex5\No core tube"
                     Dim SeletedItemWithCore As String = Application.StartupPath & "\ex5\With core tube"
                     Dim CurrentNoCore As String = Application.StartupPath & "\Sims\No core tube"

@@ -4,8 +4,9 @@
 Public Class FormSerialisor
 
     ''' <summary>
-    ''' Writes the text of every named TextBox, ComboBox, ListBox and DateTimePicker under the
-    ''' control, and the checked state of every CheckBox and RadioButton, to fileName.
+    ''' Writes the text of every named TextBox, ComboBox and ListBox under the control, the date of
+    ''' every DateTimePicker, and the checked state of every CheckBox and RadioButton, to fileName.
+    ''' Values are written culture-independent, so a file reads back on any machine.
     ''' </summary>
     Public Shared Sub Serialise(control As Control, fileName As String)
         Dim root As New XElement("Form", New XAttribute("Name", control.Name))
@@ -16,11 +17,13 @@ Public Class FormSerialisor
     Private Shared Sub AddValues(parent As Control, root As XElement)
         For Each c As Control In parent.Controls
             Dim prop As String = Nothing
-            If TypeOf c Is TextBox OrElse TypeOf c Is ComboBox OrElse TypeOf c Is ListBox OrElse TypeOf c Is DateTimePicker Then prop = "Text"
+            If TypeOf c Is TextBox OrElse TypeOf c Is ComboBox OrElse TypeOf c Is ListBox Then prop = "Text"
+            If TypeOf c Is DateTimePicker Then prop = "Value"
             If TypeOf c Is CheckBox OrElse TypeOf c Is RadioButton Then prop = "Checked"
             If prop IsNot Nothing AndAlso c.Name <> "" Then
+                Dim value = c.GetType().GetProperty(prop).GetValue(c, Nothing)
                 root.Add(New XElement("Control", New XAttribute("Name", c.Name), New XAttribute("Property", prop),
-                                      c.GetType().GetProperty(prop).GetValue(c, Nothing).ToString()))
+                                      System.ComponentModel.TypeDescriptor.GetConverter(value).ConvertToInvariantString(value)))
             End If
             AddValues(c, root)
         Next

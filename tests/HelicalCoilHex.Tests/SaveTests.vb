@@ -3,7 +3,6 @@ Public Class SaveTests
     <Fact>
     Public Sub SaveFormSavesTheInputFormAndAutoSaveSavesTheSameFileAgain()
         Ui.Run(Sub()
-                   HelicalCoilHex.NewCase.CreateNewDemoCase()
                    Forms.InputForm.Show()
                    Forms.InputForm.ShellSideNameTextBox.Text = "Hot oil"
                    Forms.InputForm.USRadioButton.Checked = True
@@ -30,7 +29,6 @@ Public Class SaveTests
     <Fact>
     Public Sub SaveFormRefusesAnEmptyName()
         Ui.Run(Sub()
-                   HelicalCoilHex.NewCase.CreateNewDemoCase()
                    Ui.Click(Forms.SoftwareMainForm.SaveButton)
                    Ui.Click(Forms.SaveForm.SaveButton)
                    Assert.Equal("Please enter a file name under ID", Messages.Single())

@@ -58,6 +58,7 @@ Friend Module Ui
                                   Messages.Clear()
                                   Replies.Clear()
                                   Failures.Clear()
+                                  NewCase()
                                   body()
                                   Application.DoEvents()
                                   If Failures.Count > 0 Then Throw Failures(0)
@@ -66,6 +67,21 @@ Friend Module Ui
                               End Try
                           End Sub)
         If failure IsNot Nothing Then Runtime.ExceptionServices.ExceptionDispatchInfo.Capture(failure).Throw()
+    End Sub
+
+    ''' <summary>
+    ''' Starts each test from a new case, as the program's New button does, and drops the forms
+    ''' that earlier tests made but never showed, which a new case does not reach.
+    ''' </summary>
+    Private Sub NewCase()
+        HelicalCoilHex.NewCase.CreateNewDemoCase()
+        For Each field In GetType(HelicalCoilHex.My.MyProject.MyForms).GetFields(Reflection.BindingFlags.Public Or Reflection.BindingFlags.Instance)
+            Dim made = TryCast(field.GetValue(Forms), Form)
+            If made IsNot Nothing AndAlso made IsNot MainWindow AndAlso made.Name <> "Main" Then
+                made.Dispose()
+                field.SetValue(Forms, Nothing)
+            End If
+        Next
     End Sub
 
     ''' <summary>The program's default form instances on its thread.</summary>

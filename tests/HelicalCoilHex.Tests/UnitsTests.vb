@@ -3,7 +3,6 @@ Public Class UnitsTests
     <Fact>
     Public Sub UnitsWindowSwitchesTheOpenInputForm()
         Ui.Run(Sub()
-                   HelicalCoilHex.NewCase.CreateNewDemoCase()
                    HelicalCoilHex.SIUnits = True
                    HelicalCoilHex.USUnits = False
                    Forms.InputForm.Show()
