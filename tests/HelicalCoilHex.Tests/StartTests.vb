@@ -26,4 +26,58 @@ Public Class StartTests
                End Sub)
     End Sub
 
+    <Fact>
+    Public Sub UpdateCheckComparesTheServedVersionWithThisBuild()
+        Dim addresses = File.ReadAllLines(Path.Combine(Application.StartupPath, "vhistlocation.txt")).Select(Function(a) New Uri(a)).ToArray()
+        Dim served As String = Nothing
+        Using listener As New Net.HttpListener()
+            listener.Prefixes.Add(addresses(0).GetLeftPart(UriPartial.Authority) & "/")
+            listener.Start()
+            Threading.Tasks.Task.Run(Sub()
+                                         Do
+                                             Dim context = listener.GetContext()
+                                             Dim body = Text.Encoding.UTF8.GetBytes(If(context.Request.Url.AbsolutePath = addresses(0).AbsolutePath, served, "v1 first release"))
+                                             context.Response.OutputStream.Write(body, 0, body.Length)
+                                             context.Response.Close()
+                                         Loop
+                                     End Sub)
+            Ui.Run(Sub()
+                       Forms.SoftwareMainForm.CheckVersionHistoryToolStripMenuItem.PerformClick()
+                       Dim check = Forms.CheckForUpdateForm
+                       served = Application.ProductVersion
+                       Ui.Click(check.CheckButton)
+                       Assert.Equal("You have the Latest version!", check.MessageLabel.Text)
+                       Assert.Contains("v1 first release", check.HistoryTextBox.Text)
+                       served = "99.0.0.0"
+                       Ui.Click(check.CheckButton)
+                       Assert.StartsWith("There is an updated version", check.MessageLabel.Text)
+                       Assert.Equal("99.0.0.0", check.LatestVersionLabel.Text)
+                   End Sub)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub PropertiesDatabaseButtonStartsThePathSavedInSettings()
+        Dim marker = Path.GetTempFileName()
+        File.Delete(marker)
+        Dim database = Path.GetTempFileName()
+        File.WriteAllText(database, "#!/bin/sh" & vbLf & "touch '" & marker & "'" & vbLf)
+        Process.Start("chmod", "+x " & database).WaitForExit()
+        Dim settings = Path.Combine(Application.StartupPath, "settings.dat")
+        File.WriteAllLines(settings, {"True", "False", "True", database, "False", "True"})
+        Try
+            Ui.Run(Sub() Ui.Click(Forms.SoftwareMainForm.PhysDBButton))
+            Dim waited = 0
+            While Not File.Exists(marker) AndAlso waited < 100
+                Threading.Thread.Sleep(50)
+                waited += 1
+            End While
+            Assert.True(File.Exists(marker))
+        Finally
+            File.Delete(settings)
+            File.Delete(database)
+            File.Delete(marker)
+        End Try
+    End Sub
+
 End Class

@@ -1,0 +1,23 @@
+Public Class PrintTests
+
+    <Fact>
+    Public Sub ResultsPrintOnSeveralPagesWithoutRepeatingARow()
+        Ui.Run(Sub()
+                   Forms.Main.ExampleSelectComboBox.Text = "Example 1 - SI UNITS"
+                   Ui.Click(Forms.Main.StartButton)
+                   Ui.Click(Forms.InputForm.ResultButton)
+                   Dim results = Forms.ResultsForm
+                   Dim nextRow = GetType(HelicalCoilHex.ResultsForm).GetField("mRow", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
+                   Dim pageEnds As New List(Of Integer)
+                   AddHandler results.PrintDocument1.PrintPage, Sub(sender, e) pageEnds.Add(nextRow.GetValue(results))
+                   results.PrintDocument1.PrintController = New Printing.PreviewPrintController()
+                   results.PrintDocument1.Print()
+                   Assert.True(pageEnds.Count > 1)
+                   For page = 1 To pageEnds.Count - 1
+                       Assert.True(pageEnds(page) > pageEnds(page - 1))
+                   Next
+                   Assert.Equal(results.DataGridView1.RowCount, pageEnds.Last())
+               End Sub)
+    End Sub
+
+End Class
