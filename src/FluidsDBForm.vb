@@ -36,13 +36,14 @@ Public Class FluidsDBForm
             USUnits = False
             MyUnits()
 
-            ' SI offers 'C and 'K, while US offers only 'F.
+            ' SI offers 'C and 'K, while US offers only 'F. The default unit is picked once its item
+            ' is in the drop-down list, which takes no other text.
             TemperatureComboBox.Items.Clear()
 
 
-            TemperatureComboBox.Text = "'C"
             TemperatureComboBox.Items.Add("'C")
             TemperatureComboBox.Items.Add("'K")
+            TemperatureComboBox.Text = "'C"
 
             SpecificHeatUnitLabel.Text = MyUnitsModule.CpUnit
             ViscocityUnitLabel.Text = MyUnitsModule.ViscosityUnit
@@ -68,8 +69,8 @@ Public Class FluidsDBForm
             TemperatureComboBox.Items.Clear()
 
 
-            TemperatureComboBox.Text = "'F"
             TemperatureComboBox.Items.Add("'F")
+            TemperatureComboBox.Text = "'F"
 
             SpecificHeatUnitLabel.Text = MyUnitsModule.CpUnit
             ViscocityUnitLabel.Text = MyUnitsModule.ViscosityUnit

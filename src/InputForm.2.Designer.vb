@@ -202,6 +202,7 @@ Partial Class InputForm
         Me.DataGridViewTextBoxColumn5 = New System.Windows.Forms.DataGridViewTextBoxColumn()
         Me.DataGridViewTextBoxColumn6 = New System.Windows.Forms.DataGridViewTextBoxColumn()
         Me.Column8 = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.DataGridViewTextBoxColumn7 = New System.Windows.Forms.DataGridViewTextBoxColumn()
         Me.S_NuTextBox = New System.Windows.Forms.TextBox()
         Me.Label72 = New System.Windows.Forms.Label()
         Me.TabPage9 = New System.Windows.Forms.TabPage()
@@ -233,6 +234,7 @@ Partial Class InputForm
         Me.Column5 = New System.Windows.Forms.DataGridViewTextBoxColumn()
         Me.Column6 = New System.Windows.Forms.DataGridViewTextBoxColumn()
         Me.Column7 = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.Column9 = New System.Windows.Forms.DataGridViewTextBoxColumn()
         Me.TUserNuLabelButton = New System.Windows.Forms.Label()
         Me.TabPage12 = New System.Windows.Forms.TabPage()
         Me.MSGLabel = New System.Windows.Forms.Label()
@@ -2584,7 +2586,7 @@ Partial Class InputForm
         Me.SCorr2DataGridView.AllowUserToDeleteRows = False
         Me.SCorr2DataGridView.BackgroundColor = System.Drawing.Color.GhostWhite
         Me.SCorr2DataGridView.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
-        Me.SCorr2DataGridView.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.DataGridViewTextBoxColumn1, Me.DataGridViewTextBoxColumn2, Me.DataGridViewTextBoxColumn3, Me.DataGridViewTextBoxColumn4, Me.DataGridViewTextBoxColumn5, Me.DataGridViewTextBoxColumn6, Me.Column8})
+        Me.SCorr2DataGridView.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.DataGridViewTextBoxColumn1, Me.DataGridViewTextBoxColumn2, Me.DataGridViewTextBoxColumn3, Me.DataGridViewTextBoxColumn4, Me.DataGridViewTextBoxColumn5, Me.DataGridViewTextBoxColumn6, Me.Column8, Me.DataGridViewTextBoxColumn7})
         Me.SCorr2DataGridView.Location = New System.Drawing.Point(6, 6)
         Me.SCorr2DataGridView.Name = "SCorr2DataGridView"
         Me.SCorr2DataGridView.ReadOnly = True
@@ -2644,6 +2646,13 @@ Partial Class InputForm
         Me.Column8.HeaderText = "Format"
         Me.Column8.Name = "Column8"
         Me.Column8.ReadOnly = True
+        '
+        'DataGridViewTextBoxColumn7
+        '
+        Me.DataGridViewTextBoxColumn7.HeaderText = "Side"
+        Me.DataGridViewTextBoxColumn7.Name = "DataGridViewTextBoxColumn7"
+        Me.DataGridViewTextBoxColumn7.ReadOnly = True
+        Me.DataGridViewTextBoxColumn7.Visible = False
         '
         'S_NuTextBox
         '
@@ -2911,7 +2920,7 @@ Partial Class InputForm
         Me.TCorr2DataGridView.AllowUserToDeleteRows = False
         Me.TCorr2DataGridView.BackgroundColor = System.Drawing.Color.GhostWhite
         Me.TCorr2DataGridView.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
-        Me.TCorr2DataGridView.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.Column1, Me.Column2, Me.Column3, Me.Column4, Me.Column5, Me.Column6, Me.Column7})
+        Me.TCorr2DataGridView.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.Column1, Me.Column2, Me.Column3, Me.Column4, Me.Column5, Me.Column6, Me.Column7, Me.Column9})
         Me.TCorr2DataGridView.Location = New System.Drawing.Point(9, 6)
         Me.TCorr2DataGridView.Name = "TCorr2DataGridView"
         Me.TCorr2DataGridView.ReadOnly = True
@@ -2971,6 +2980,13 @@ Partial Class InputForm
         Me.Column7.HeaderText = "Format"
         Me.Column7.Name = "Column7"
         Me.Column7.ReadOnly = True
+        '
+        'Column9
+        '
+        Me.Column9.HeaderText = "Side"
+        Me.Column9.Name = "Column9"
+        Me.Column9.ReadOnly = True
+        Me.Column9.Visible = False
         '
         'TUserNuLabelButton
         '

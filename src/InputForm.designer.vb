@@ -254,6 +254,8 @@ Partial Class InputForm
     Friend WithEvents Column5 As System.Windows.Forms.DataGridViewTextBoxColumn
     Friend WithEvents Column6 As System.Windows.Forms.DataGridViewTextBoxColumn
     Friend WithEvents Column7 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents Column9 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn7 As System.Windows.Forms.DataGridViewTextBoxColumn
     Friend WithEvents TabPage12 As System.Windows.Forms.TabPage
     Friend WithEvents CaseIDTextBox As System.Windows.Forms.TextBox
     Friend WithEvents CaseIDLabel As System.Windows.Forms.Label

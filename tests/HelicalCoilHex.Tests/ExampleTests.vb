@@ -1,3 +1,4 @@
+<Collection("Program")>
 Public Class ExampleTests
 
     Private Shared Sub StartExample(name As String)

@@ -3,18 +3,32 @@
 ' shown meanwhile are answered from Replies (Yes when it is empty) and their texts kept in Messages.
 <Assembly: CollectionBehavior(DisableTestParallelization:=True)>
 
+<CollectionDefinition("Program")>
+Public Class ProgramCollection
+    Implements ICollectionFixture(Of ProgramFixture)
+End Class
+
+''' <summary>Ends the program after the last test, so that its thread is gone before the runner exits.</summary>
+Public Class ProgramFixture
+    Implements IDisposable
+    Public Sub Dispose() Implements IDisposable.Dispose
+        Ui.EndProgram()
+    End Sub
+End Class
+
 Friend Module Ui
     Public ReadOnly Replies As New Queue(Of DialogResult)
     Public ReadOnly Messages As New List(Of String)
     Private ReadOnly Failures As New List(Of Exception)
     Private ReadOnly Started As New Threading.ManualResetEventSlim()
     Private MainWindow As Form
+    Private ProgramThread As Threading.Thread
 
     Private Sub EnsureStarted()
         If MainWindow IsNot Nothing Then Exit Sub
-        Dim t As New Threading.Thread(AddressOf RunProgram) With {.IsBackground = True}
-        t.SetApartmentState(Threading.ApartmentState.STA)
-        t.Start()
+        ProgramThread = New Threading.Thread(AddressOf RunProgram) With {.IsBackground = True}
+        ProgramThread.SetApartmentState(Threading.ApartmentState.STA)
+        ProgramThread.Start()
         Started.Wait()
     End Sub
 
@@ -47,6 +61,16 @@ Friend Module Ui
                 f.DialogResult = If(Replies.Count > 0, Replies.Dequeue(), DialogResult.Yes)
             End If
         Next
+    End Sub
+
+    ''' <summary>
+    ''' Disposing the main window ends the program's message loop without the main window's Closing
+    ''' handler, whose Application.Exit recurses under Mono.
+    ''' </summary>
+    Public Sub EndProgram()
+        If MainWindow Is Nothing Then Exit Sub
+        MainWindow.Invoke(Sub() MainWindow.Dispose())
+        ProgramThread.Join(10000)
     End Sub
 
     ''' <summary>Runs the test body on the program's thread and rethrows what it throws.</summary>

@@ -1,0 +1,61 @@
+<Collection("Program")>
+Public Class CorrelationTests
+
+    Private Shared Function Names(grid As DataGridView) As String()
+        Return grid.Rows.Cast(Of DataGridViewRow).Select(Function(r) CStr(r.Cells(0).Value)).ToArray()
+    End Function
+
+    <Fact>
+    Public Sub UserCorrelationsAreSavedAndSortedIntoTheInputFormGridsBySide()
+        Dim nudata = Path.Combine(Application.StartupPath, "nudata.csv")
+        File.Delete(nudata)
+        Try
+            Ui.Run(Sub()
+                       Ui.Click(Forms.SoftwareMainForm.UserCorrelationsButton)
+                       Dim f = Forms.AddCorrelationForm
+                       f.NameTextBox.Text = "Shell one"
+                       f.CTextBox.Text = "0.2"
+                       f.nTextBox.Text = "0.6"
+                       f.mTextBox.Text = "0.33"
+                       f.SideComboBox.Text = "Shell"
+                       Ui.Click(f.AddButton)
+                       f.Format2RadioButton.Checked = True
+                       f.kTextBox.Text = ""
+                       Ui.Click(f.AddButton)
+                       Assert.Equal("Please Enter 'k' Variable", Messages.Single())
+                       f.NameTextBox.Text = "Tube two"
+                       f.kTextBox.Text = "0.14"
+                       f.SideComboBox.Text = "Tube"
+                       Ui.Click(f.AddButton)
+                       f.Format3RadioButton.Checked = True
+                       f.NameTextBox.Text = "Both three"
+                       f.SideComboBox.SelectedIndex = -1
+                       Ui.Click(f.AddButton)
+                       f.mTextBox.Text = ""
+                       Ui.Click(f.AddButton)
+                       Assert.Equal("Please Enter 'm' Variable", Messages.Last())
+                       Assert.Equal({"Shell one;0.2;0.6;0.33;0;Nu = 0.2 * [Re^0.6] * [Pr^0.33];1;Shell",
+                                     "Tube two;0.2;0.6;0.33;0.14;Nu = 0.2 * [Re^0.6] * [Pr^0.33] * [u/uw]^0.14;2;Tube",
+                                     "Both three;0.2;0.6;0.33;0;Nu = 0.2 * [Dn^0.6] * [Pr^0.33];3;Both"}, File.ReadAllLines(nudata))
+
+                       ' A newly shown input form reads the file into its grids.
+                       HelicalCoilHex.SIUnits = True
+                       HelicalCoilHex.USUnits = False
+                       Dim input = Forms.InputForm
+                       input.Show()
+                       Assert.Equal("kg/h", input.MassFlowUnitLabel.Text)
+                       Assert.Equal({"Shell one", "Both three"}, Names(input.SCorr2DataGridView))
+                       Assert.Equal({"Tube two", "Both three"}, Names(input.TCorr2DataGridView))
+
+                       f.DataGridView1.Rows.RemoveAt(0)
+                       Assert.Equal(2, File.ReadAllLines(nudata).Length)
+                       Ui.Click(input.refreshShellUserNuPictureBox)
+                       Assert.Equal({"Both three"}, Names(input.SCorr2DataGridView))
+                       Assert.Equal({"Tube two", "Both three"}, Names(input.TCorr2DataGridView))
+                   End Sub)
+        Finally
+            File.Delete(nudata)
+        End Try
+    End Sub
+
+End Class
