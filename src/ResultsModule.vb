@@ -110,32 +110,29 @@ Module ResultsModule
 
         selectedtext = ""
 
-        ' first get the column names
-        col = dgv.Columns.GetFirstColumn(DataGridViewElementStates.Visible)
+        ' first get the column names; the visible columns are taken in display order (Mono does not
+        ' implement GetFirstColumn and GetNextColumn)
+        Dim visibleColumns = dgv.Columns.Cast(Of DataGridViewColumn).Where(Function(c) c.Visible).OrderBy(Function(c) c.DisplayIndex).ToList()
 
-        ' This needs at least one visible column, because GetFirstColumn returns Nothing when
-        ' there is none and col.HeaderText would then throw.
-        Do
+        ' This needs at least one visible column; with none, the Substring below throws.
+        For Each col In visibleColumns
             'Use the Col.HeaderText if you want to use the headings, otherwise use Col.Name for the variable names
             selectedtext &= col.HeaderText & vbTab
-            col = dgv.Columns.GetNextColumn(col, DataGridViewElementStates.Visible, DataGridViewElementStates.None)
-        Loop While col IsNot Nothing
+        Next
 
         ' remove the last vbTab & replace it with vbCrLf
         selectedtext = selectedtext.Substring(0, selectedtext.Length - 1)
         selectedtext &= Environment.NewLine
 
         For Each sr In dgv.Rows
-            col = dgv.Columns.GetFirstColumn(DataGridViewElementStates.Visible)
-            Do
+            For Each col In visibleColumns
                 ' An empty cell still gets its tab, so every later value stays under its own
                 ' header.
                 If sr.Cells(col.Index).Value IsNot Nothing Then
                     selectedtext &= sr.Cells(col.Index).Value.ToString()
                 End If
                 selectedtext &= vbTab
-                col = dgv.Columns.GetNextColumn(col, DataGridViewElementStates.Visible, DataGridViewElementStates.None)
-            Loop While col IsNot Nothing
+            Next
             ' remove the last vbTab & replace it with vbCrLf
             selectedtext = selectedtext.Substring(0, selectedtext.Length - 1)
             ' The trailing tab is trimmed before the newline, so the cells "a" and "b" give the

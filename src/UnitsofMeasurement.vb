@@ -27,7 +27,15 @@ Public Class UnitsofMeasurement
         If SIUnits Then DegreesC = DegreesCRadioButton.Checked
         Call MyUnits()
         If InputForm.Visible Then
-            If SIUnits Then InputForm.SIRadioButton.Checked = True Else InputForm.USRadioButton.Checked = True
+            ' The input form's unit buttons do not check each other off, and their handlers run on
+            ' either change, so the old one is cleared first and the new one checked last.
+            If SIUnits Then
+                InputForm.USRadioButton.Checked = False
+                InputForm.SIRadioButton.Checked = True
+            Else
+                InputForm.SIRadioButton.Checked = False
+                InputForm.USRadioButton.Checked = True
+            End If
             InputForm.SetFormUnits()
         End If
         Me.Close()

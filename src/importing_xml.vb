@@ -24,7 +24,7 @@ Module importing_xml
         'Evaluating Physical Properties
 
         nodeValue = xmldoc.GetElementsByTagName("Properties")(0)
-        If Not nodeValue.Name = Nothing Then
+        If Not nodeValue Is Nothing Then
         Else
             MsgBox("Invalid Property File!," + vbCrLf + "Please make sure that you generate this file using GarreTor Physical Properties database", MsgBoxStyle.Critical)
             Exit Function

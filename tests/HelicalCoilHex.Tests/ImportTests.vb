@@ -23,4 +23,17 @@ Public Class ImportTests
         File.Delete(xml)
     End Sub
 
+    <Fact>
+    Public Sub ImportRefusesAFileWithoutProperties()
+        Dim xml = Path.GetTempFileName()
+        File.WriteAllText(xml, "<Data><Property><Component>Water</Component></Property></Data>")
+        Ui.Run(Sub()
+                   Ui.Click(Forms.SoftwareMainForm.xml_importButton)
+                   HelicalCoilHex.importing_xml.Myxml_import(xml)
+                   Assert.StartsWith("Invalid Property File!", Messages.Single())
+                   Assert.Empty(Forms.xml_importer.ComponentListBox.Items)
+               End Sub)
+        File.Delete(xml)
+    End Sub
+
 End Class

@@ -14,6 +14,7 @@ Public Class UnitsTests
                    Ui.Click(Forms.UnitsofMeasurement.ApplyButton)
                    Assert.True(HelicalCoilHex.USUnits)
                    Assert.True(Forms.InputForm.USRadioButton.Checked)
+                   Assert.False(Forms.InputForm.SIRadioButton.Checked)
                    Assert.Equal("lb/h", Forms.InputForm.MassFlowUnitLabel.Text)
                    Assert.Equal("'F", Forms.InputForm.InletTempUnitLabel.Text)
 
@@ -22,6 +23,7 @@ Public Class UnitsTests
                    Forms.UnitsofMeasurement.DegreesKRadioButton.Checked = True
                    Ui.Click(Forms.UnitsofMeasurement.ApplyButton)
                    Assert.False(HelicalCoilHex.DegreesC)
+                   Assert.True(Forms.InputForm.SIRadioButton.Checked)
                    Assert.Equal("kg/h", Forms.InputForm.MassFlowUnitLabel.Text)
                    Assert.Equal("'K", Forms.InputForm.InletTempUnitLabel.Text)
                End Sub)
