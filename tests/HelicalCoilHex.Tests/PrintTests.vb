@@ -21,4 +21,21 @@ Public Class PrintTests
                End Sub)
     End Sub
 
+    <Fact>
+    Public Sub DrawingSummaryPrintsItsGridAndDrawing()
+        Ui.Run(Sub()
+                   Forms.Main.ExampleSelectComboBox.Text = "Example 4 - SI UNITS"
+                   Ui.Click(Forms.Main.StartButton)
+                   Ui.Click(Forms.InputForm.ResultButton)
+                   Dim summary = Forms.DrawingSummary
+                   Assert.True(summary.s_Hoz4_PictureBox.Visible)
+                   Dim pages = 0
+                   AddHandler summary.PrintDocument1.PrintPage, Sub(sender, e) pages += 1
+                   summary.PrintDocument1.PrintController = New Printing.PreviewPrintController()
+                   summary.PrintDocument1.Print()
+                   Assert.Equal(1, pages)
+                   Assert.Equal(summary.DataGridView1.RowCount, GetType(HelicalCoilHex.DrawingSummary).GetField("mRow", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(summary))
+               End Sub)
+    End Sub
+
 End Class

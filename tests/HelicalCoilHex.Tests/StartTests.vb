@@ -81,4 +81,24 @@ Public Class StartTests
         End Try
     End Sub
 
+    <Fact>
+    Public Sub HelpOpensItsFileAndFoulingOffersOnlyAVideo()
+        Dim help = Path.Combine(Application.StartupPath, "hchexhelp.pdf")
+        Ui.Run(Sub()
+                   Ui.Click(Forms.SoftwareMainForm.Help1Button)
+                   Assert.Empty(Messages)
+                   File.Move(help, help & ".moved")
+                   Try
+                       Ui.Click(Forms.SoftwareMainForm.Help1Button)
+                   Finally
+                       File.Move(help & ".moved", help)
+                   End Try
+                   Assert.Equal("Failed to open the help file - File doesn't exist!", Messages.Single())
+
+                   Replies.Enqueue(DialogResult.No)
+                   Ui.Click(Forms.SoftwareMainForm.FoulingButton)
+                   Assert.StartsWith("The Fouling factors database isn't incuded with this Demo", Messages.Last())
+               End Sub)
+    End Sub
+
 End Class
