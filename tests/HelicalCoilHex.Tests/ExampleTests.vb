@@ -1,15 +1,10 @@
 <Collection("Program")>
 Public Class ExampleTests
 
-    Private Shared Sub StartExample(name As String)
-        Forms.Main.ExampleSelectComboBox.Text = name
-        Ui.Click(Forms.Main.StartButton)
-    End Sub
-
     <Fact>
     Public Sub Example1FillsTheInputFormAndItsResults()
         Ui.Run(Sub()
-                   StartExample("Example 1 - SI UNITS")
+                   Ui.StartExample("Example 1 - SI UNITS")
                    Dim input = Forms.InputForm
                    Assert.True(input.Visible)
                    Assert.Equal("60", input.T_T1TempTextBox.Text)
@@ -48,7 +43,7 @@ Public Class ExampleTests
     <Fact>
     Public Sub Example5ListsBothCasesAndLoadsThePickedOne()
         Ui.Run(Sub()
-                   StartExample("Example 5 - MULTICASE SI UNITS")
+                   Ui.StartExample("Example 5 - MULTICASE SI UNITS")
                    Dim sims = Forms.SimsForm
                    Assert.Equal({"With core tube", "No core tube"}, sims.CasesListBox.Items.Cast(Of String))
                    sims.CasesListBox.Text = "No core tube"
@@ -70,7 +65,7 @@ Public Class ExampleTests
     <Fact>
     Public Sub ChartPlotsExample1WithoutATemperatureCross()
         Ui.Run(Sub()
-                   StartExample("Example 1 - SI UNITS")
+                   Ui.StartExample("Example 1 - SI UNITS")
                    Ui.Click(Forms.InputForm.ChartButton)
                    Ui.Click(Forms.ChartForm.PlotButton)
                    Dim chart = Forms.ChartForm.Chart1

@@ -4,8 +4,7 @@ Public Class PrintTests
     <Fact>
     Public Sub ResultsPrintOnSeveralPagesWithoutRepeatingARow()
         Ui.Run(Sub()
-                   Forms.Main.ExampleSelectComboBox.Text = "Example 1 - SI UNITS"
-                   Ui.Click(Forms.Main.StartButton)
+                   Ui.StartExample("Example 1 - SI UNITS")
                    Ui.Click(Forms.InputForm.ResultButton)
                    Dim results = Forms.ResultsForm
                    Dim nextRow = GetType(HelicalCoilHex.ResultsForm).GetField("mRow", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
@@ -24,8 +23,7 @@ Public Class PrintTests
     <Fact>
     Public Sub DrawingSummaryPrintsItsGridAndDrawing()
         Ui.Run(Sub()
-                   Forms.Main.ExampleSelectComboBox.Text = "Example 4 - SI UNITS"
-                   Ui.Click(Forms.Main.StartButton)
+                   Ui.StartExample("Example 4 - SI UNITS")
                    Ui.Click(Forms.InputForm.ResultButton)
                    Dim summary = Forms.DrawingSummary
                    Assert.True(summary.s_Hoz4_PictureBox.Visible)

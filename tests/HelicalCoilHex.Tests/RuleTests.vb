@@ -40,8 +40,7 @@ Public Class RuleTests
         Dim desktop = Environment.GetFolderPath(Environment.SpecialFolder.DesktopDirectory)
         Directory.CreateDirectory(desktop)
         Ui.Run(Sub()
-                   Forms.Main.ExampleSelectComboBox.Text = "Example 1 - SI UNITS"
-                   Ui.Click(Forms.Main.StartButton)
+                   Ui.StartExample("Example 1 - SI UNITS")
                    Ui.Click(Forms.InputForm.ResultButton)
                    Ui.Click(Forms.ResultsForm.ExportCSVButton)
                    Dim exported = Directory.GetFiles(desktop, "HCHex Summary of results - *.csv").Single()

@@ -115,6 +115,12 @@ Friend Module Ui
         End Get
     End Property
 
+    ''' <summary>Picks an example in Main and presses Start, as a user does.</summary>
+    Public Sub StartExample(name As String)
+        Forms.Main.ExampleSelectComboBox.Text = name
+        Click(Forms.Main.StartButton)
+    End Sub
+
     ''' <summary>Clicks a button as a user does, on whichever tab it stands.</summary>
     Public Sub Click(button As Control)
         button.GetType().GetMethod("OnClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(button, {EventArgs.Empty})
