@@ -129,6 +129,8 @@ Public Class SoftwareMainForm
     ''' </summary>
     Private Sub SoftwareMainForm_Closing(sender As Object, e As CancelEventArgs) Handles MyBase.Closing
         On Error Resume Next
+        ' Under Mono, Application.Exit raises this event again, which would recurse without end.
+        RemoveHandler MyBase.Closing, AddressOf SoftwareMainForm_Closing
         Application.Exit()
     End Sub
 

@@ -63,10 +63,7 @@ Friend Module Ui
         Next
     End Sub
 
-    ''' <summary>
-    ''' Disposing the main window ends the program's message loop without the main window's Closing
-    ''' handler, whose Application.Exit recurses under Mono.
-    ''' </summary>
+    ''' <summary>Disposing the main window ends the program's message loop and its thread.</summary>
     Public Sub EndProgram()
         If MainWindow Is Nothing Then Exit Sub
         MainWindow.Invoke(Sub() MainWindow.Dispose())
