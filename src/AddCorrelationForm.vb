@@ -114,7 +114,8 @@ Public Class AddCorrelationForm
         Me.MdiParent = SoftwareMainForm
         If System.IO.File.Exists(Application.StartupPath & "\nudata.csv") Then
             Dim filePath As String = Application.StartupPath & "\nudata.csv"
-            readfiletodatagrid(filePath)
+            ' Mono raises Load again when MdiParent is set; the rows read then are kept.
+            If DataGridView1.RowCount = 0 Then readfiletodatagrid(filePath)
         End If
         With DataGridView1
             .AllowUserToAddRows = False
@@ -193,9 +194,11 @@ Public Class AddCorrelationForm
 
     ''' <summary>
     ''' A row removed with the Delete key is written to the file at once, without pressing Save.
+    ''' The rows that Mono's grid clears while the closed form is disposed are not.
     ''' </summary>
     Private Sub DataGridView1_RowsRemoved(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewRowsRemovedEventArgs) Handles DataGridView1.RowsRemoved
         On Error Resume Next
+        If Disposing Then Exit Sub
         CorrelationLabel.Text = ""
         Dim filepath As String = Application.StartupPath & "\nudata.csv"
         SaveGridDataInFile(filepath, DataGridView1)

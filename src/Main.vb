@@ -212,7 +212,7 @@ Public Class Main
         End Try
     End Sub
 
-    Private Sub Label1_Click(sender As Object, e As EventArgs)
+    Private Sub Label1_Click(sender As Object, e As EventArgs) Handles LinkLabel3.LinkClicked
         On Error Resume Next
         System.Diagnostics.Process.Start("https://www.vendor-products.example")
     End Sub

@@ -10,6 +10,8 @@ Public Class UnitsofMeasurement
         SIRadioButton.Checked = Not USUnits
         DegreesCRadioButton.Checked = DegreesC
         DegreesKRadioButton.Checked = Not DegreesC
+        ' SI's handler does not run when its button stays unchecked, so the group is set here too.
+        TemperatureGroupBox.Enabled = SIRadioButton.Checked
     End Sub
 
     Private Sub SIRadioButton_CheckedChanged(sender As Object, e As EventArgs) Handles SIRadioButton.CheckedChanged

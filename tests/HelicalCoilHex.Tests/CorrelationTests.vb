@@ -8,9 +8,20 @@ Public Class CorrelationTests
     <Fact>
     Public Sub UserCorrelationsAreSavedAndSortedIntoTheInputFormGridsBySide()
         Dim nudata = Path.Combine(Application.StartupPath, "nudata.csv")
-        File.Delete(nudata)
+        Dim given = {"Mine;0.2;0.6;0.33;0;Nu = 0.2 * [Re^0.6] * [Pr^0.33];1;Shell",
+                     "Theirs;0.3;0.5;0.4;0;Nu = 0.3 * [Re^0.5] * [Pr^0.4];1;Tube"}
+        File.WriteAllLines(nudata, given)
         Try
             Ui.Run(Sub()
+                       ' Opening the window shows each line once; closing it leaves the file as it was.
+                       For Each time In {1, 2}
+                           Ui.Click(Forms.SoftwareMainForm.UserCorrelationsButton)
+                           Assert.Equal({"Mine", "Theirs"}, Names(Forms.AddCorrelationForm.DataGridView1))
+                           Ui.Click(Forms.AddCorrelationForm.CloseButton)
+                           Application.DoEvents()
+                           Assert.Equal(given, File.ReadAllLines(nudata))
+                       Next
+                       File.Delete(nudata)
                        Ui.Click(Forms.SoftwareMainForm.UserCorrelationsButton)
                        Dim f = Forms.AddCorrelationForm
                        f.NameTextBox.Text = "Shell one"
@@ -47,7 +58,9 @@ Public Class CorrelationTests
                        Assert.Equal({"Shell one", "Both three"}, Names(input.SCorr2DataGridView))
                        Assert.Equal({"Tube two", "Both three"}, Names(input.TCorr2DataGridView))
 
-                       f.DataGridView1.Rows.RemoveAt(0)
+                       ' A row deleted with the Delete key is written to the file at once.
+                       f.DataGridView1.Rows(0).Selected = True
+                       GetType(DataGridView).GetMethod("ProcessDeleteKey", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(f.DataGridView1, {Keys.Delete})
                        Assert.Equal(2, File.ReadAllLines(nudata).Length)
                        Ui.Click(input.refreshShellUserNuPictureBox)
                        Assert.Equal({"Both three"}, Names(input.SCorr2DataGridView))

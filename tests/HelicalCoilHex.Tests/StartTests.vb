@@ -68,12 +68,7 @@ Public Class StartTests
         File.WriteAllLines(settings, {"True", "False", "True", database, "False", "True"})
         Try
             Ui.Run(Sub() Ui.Click(Forms.SoftwareMainForm.PhysDBButton))
-            Dim waited = 0
-            While Not File.Exists(marker) AndAlso waited < 100
-                Threading.Thread.Sleep(50)
-                waited += 1
-            End While
-            Assert.True(File.Exists(marker))
+            Assert.True(Ui.Appears(marker))
         Finally
             File.Delete(settings)
             File.Delete(database)
@@ -82,9 +77,17 @@ Public Class StartTests
     End Sub
 
     <Fact>
-    Public Sub HelpOpensItsFileAndFoulingOffersOnlyAVideo()
+    Public Sub HelpAndWebLinksOpenTheirTargetsAndFoulingOffersOnlyAVideo()
         Dim help = Path.Combine(Application.StartupPath, "hchexhelp.pdf")
+        ' Mono starts an address handed to Process.Start as a path under the current folder, so a
+        ' script standing there shows that the link opened exactly its address.
+        Dim site = Path.Combine(Environment.CurrentDirectory, "https:", "www.vendor-products.example")
+        Directory.CreateDirectory(Path.GetDirectoryName(site))
+        File.WriteAllText(site, "#!/bin/sh" & vbLf & "touch ""$0.opened""" & vbLf)
+        Process.Start("chmod", "+x " & site).WaitForExit()
         Ui.Run(Sub()
+                   Dim link = Forms.Main.LinkLabel3
+                   link.GetType().GetMethod("OnLinkClicked", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(link, {New LinkLabelLinkClickedEventArgs(link.Links(0))})
                    Ui.Click(Forms.SoftwareMainForm.Help1Button)
                    Assert.Empty(Messages)
                    File.Move(help, help & ".moved")
@@ -99,6 +102,9 @@ Public Class StartTests
                    Ui.Click(Forms.SoftwareMainForm.FoulingButton)
                    Assert.StartsWith("The Fouling factors database isn't incuded with this Demo", Messages.Last())
                End Sub)
+        Dim opened = Ui.Appears(site & ".opened")
+        Directory.Delete(Path.GetDirectoryName(site), True)
+        Assert.True(opened)
     End Sub
 
 End Class

@@ -118,6 +118,15 @@ Friend Module Ui
         Click(Forms.Main.StartButton)
     End Sub
 
+    ''' <summary>Waits up to five seconds for a file that a started process makes.</summary>
+    Public Function Appears(file As String) As Boolean
+        For waited = 1 To 100
+            If IO.File.Exists(file) Then Return True
+            Threading.Thread.Sleep(50)
+        Next
+        Return IO.File.Exists(file)
+    End Function
+
     ''' <summary>Clicks a button as a user does, on whichever tab it stands.</summary>
     Public Sub Click(button As Control)
         button.GetType().GetMethod("OnClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(button, {EventArgs.Empty})

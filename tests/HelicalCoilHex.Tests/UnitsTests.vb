@@ -18,8 +18,11 @@ Public Class UnitsTests
                    Assert.Equal("lb/h", Forms.InputForm.MassFlowUnitLabel.Text)
                    Assert.Equal("'F", Forms.InputForm.InletTempUnitLabel.Text)
 
+                   ' Opened under US units, the window offers 'C/'K only once SI is picked.
                    Ui.Click(Forms.SoftwareMainForm.UnitsButton)
+                   Assert.False(Forms.UnitsofMeasurement.TemperatureGroupBox.Enabled)
                    Forms.UnitsofMeasurement.SIRadioButton.Checked = True
+                   Assert.True(Forms.UnitsofMeasurement.TemperatureGroupBox.Enabled)
                    Forms.UnitsofMeasurement.DegreesKRadioButton.Checked = True
                    Ui.Click(Forms.UnitsofMeasurement.ApplyButton)
                    Assert.False(HelicalCoilHex.DegreesC)
