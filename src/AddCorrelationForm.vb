@@ -144,7 +144,7 @@ Public Class AddCorrelationForm
 
     ''' <summary>
     ''' Writes one line per row, with fields joined by ";". The whole file is overwritten, so an
-    ''' empty grid leaves an empty file.
+    ''' empty grid leaves an empty file. A failed write is passed on to the caller.
     ''' </summary>
     Private Sub SaveGridDataInFile(ByRef fName As String, ByVal dgDataView As DataGridView)
         On Error Resume Next
@@ -159,6 +159,7 @@ Public Class AddCorrelationForm
 
             If (dgDataView.Rows(rowIndex).IsNewRow = False) Then sb.AppendLine(String.Join(sDelimeter, sValueArr))
         Next
+        On Error GoTo 0
         System.IO.File.WriteAllText(sFileName, sb.ToString)
     End Sub
 
@@ -175,10 +176,13 @@ Public Class AddCorrelationForm
     End Sub
 
     Private Sub SaveButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SaveButton.Click
-        On Error Resume Next
+        On Error GoTo SaveError
         Dim filepath As String = Application.StartupPath & "\nudata.csv"
         SaveGridDataInFile(filepath, DataGridView1)
         MsgBox("Saved!", MsgBoxStyle.Information, "Save")
+        Exit Sub
+SaveError:
+        MsgBox("An error has occurred: " & Err.Description, MsgBoxStyle.Critical, "Save")
     End Sub
 
     Private Sub DataGridView1_CellContentClick(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles DataGridView1.CellContentClick
@@ -189,7 +193,8 @@ Public Class AddCorrelationForm
 
     Private Sub DataGridView1_RowEnter(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles DataGridView1.RowEnter
         On Error Resume Next
-        CorrelationLabel.Text = DataGridView1.SelectedRows(0).Cells(5).Value
+        ' RowEnter comes before the selection moves, so the entered row is taken from e.
+        CorrelationLabel.Text = DataGridView1.Rows(e.RowIndex).Cells(5).Value
     End Sub
 
     ''' <summary>

@@ -43,9 +43,8 @@ Module CalcsModule
 
     Function SetGlobalVaribles()
 
-        ' A text box that fails to convert skips only its own assignment, so that global keeps its
-        ' value from the previous call.
-        On Error Resume Next
+        ' A text box that fails to convert throws to the caller, which shows the error and goes no
+        ' further.
 
         S_FluidName = InputForm.ShellSideNameTextBox.Text
         S_MassFlow = InputForm.ShellMassFlowTextBox.Text

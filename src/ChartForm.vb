@@ -14,8 +14,8 @@ Public Class ChartForm
 
 
     ''' <summary>
-    ''' Draws one straight line per stream from x=10 to x=90. The Try has an empty Catch, so any
-    ''' exception, such as temperature text that is not a number, ends the plot with no log entry.
+    ''' Draws one straight line per stream from x=10 to x=90. Any exception, such as temperature
+    ''' text that is not a number, ends the plot with an entry in the log.
     ''' </summary>
     Private Sub PlotButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PlotButton.Click
 
@@ -88,7 +88,7 @@ Public Class ChartForm
             End If
 
             ' Text that is not a number makes a conversion to Double throw here or at the Max/Min
-            ' calls, and the plot stops silently.
+            ' calls, and the plot stops with a log entry.
             S_T1 = InputForm.S_T1TempTextBox.Text
             S_T2 = InputForm.S_T2TempTextBox.Text
             T_T1 = InputForm.T_T1TempTextBox.Text
@@ -114,6 +114,15 @@ Public Class ChartForm
 
             seriesC.Name = "Cold Side Profile"
             seriesH.Name = "Hot Side Profile"
+            ' seriesH draws the tube side, so the names swap when the shell side is the hot one.
+            If Hot_Side = "Shell Side" Then
+                seriesC.Name = "Hot Side Profile"
+                seriesH.Name = "Cold Side Profile"
+            End If
+
+            ' The axes are replaced before their limits are set, as a new axis drops them.
+            Chart1.ChartAreas("ChartArea1").AxisY = New System.Windows.Forms.DataVisualization.Charting.Axis
+            Chart1.ChartAreas("ChartArea1").AxisY2 = New System.Windows.Forms.DataVisualization.Charting.Axis
 
             Chart1.ChartAreas(0).AxisY.Maximum = Max(T_T1, T_T2, S_T1, S_T2)
             Chart1.ChartAreas(0).AxisY.Minimum = Min(T_T1, T_T2, S_T1, S_T2)
@@ -127,11 +136,7 @@ Public Class ChartForm
             seriesC.ChartType = System.Windows.Forms.DataVisualization.Charting.SeriesChartType.Line
             seriesH.ChartType = System.Windows.Forms.DataVisualization.Charting.SeriesChartType.Line
 
-            Chart1.ChartAreas("ChartArea1").AxisY = New System.Windows.Forms.DataVisualization.Charting.Axis
-
             Chart1.ChartAreas("ChartArea1").AxisY.IsMarginVisible = False
-
-            Chart1.ChartAreas("ChartArea1").AxisY2 = New System.Windows.Forms.DataVisualization.Charting.Axis
 
             Chart1.ChartAreas("ChartArea1").AxisY2.IsMarginVisible = False
 
@@ -148,7 +153,7 @@ Public Class ChartForm
             Chart1.ChartAreas("ChartArea1").AxisY2.LabelStyle.Enabled = True
 
             ' Adding seriesH first makes Series(0) the tube-side line and Series(1) the shell-side
-            ' line. Which one is hot is shown only by the colours set further down.
+            ' line. Which one is hot is shown by their names and by the colours set further down.
             Chart1.Series.Add(seriesH)
 
             Chart1.Series.Add(seriesC)
@@ -306,7 +311,7 @@ Public Class ChartForm
             End If
 
         Catch ex As Exception
-
+            SoftwareMainForm.LogListBox.Items.Insert(0, "INPUT ERROR - " & ex.Message)
         End Try
 
     End Sub

@@ -44,7 +44,7 @@ Public Class CheckForUpdateForm
             Dim remoteFileHistory As System.Net.HttpWebRequest = DirectCast(System.Net.WebRequest.Create(FileHistory), System.Net.HttpWebRequest)
 
             ' Both responses are fetched before anything is shown, so any network error lands in
-            ' the catch with the labels left empty.
+            ' the catch, which shows it, with the labels left empty.
             Dim FileVersionResponse As System.Net.HttpWebResponse = DirectCast(remoteFile.GetResponse, System.Net.HttpWebResponse)
             Dim FileHistoryResponse As System.Net.HttpWebResponse = DirectCast(remoteFileHistory.GetResponse, System.Net.HttpWebResponse)
             Dim FileVersionReader As System.IO.StreamReader
@@ -60,7 +60,8 @@ Public Class CheckForUpdateForm
             End While
 
             LatestVersionLabel.Text = VersionData
-            If Versiondatacur.Contains(VersionData) Then
+            ' The served version must match this build's exactly; a line end around it is ignored.
+            If Versiondatacur = VersionData.Trim() Then
                 MessageLabel.Text = "You have the Latest version!"
                 MessageLabel.ForeColor = Color.Green
             Else
@@ -73,7 +74,7 @@ Public Class CheckForUpdateForm
             FileVersionReader.Close()
 
         Catch ex As Exception
-
+            MsgBox("An error has occurred: " & ex.Message, MsgBoxStyle.Critical, "Error")
         End Try
 
     End Sub

@@ -22,7 +22,7 @@ Public Class DrawingSummary
             CopyDataGridViewToClipboard(DataGridView1)
 
         Catch ex As Exception
-
+            MsgBox("An error has occurred: " & ex.Message, MsgBoxStyle.Critical, "Error")
         End Try
     End Sub
 
@@ -38,13 +38,16 @@ Public Class DrawingSummary
             Call subExportDGVToCSV(fpath & "\" & fname & ".csv", DataGridView1, False, ",")
 
         Catch ex As Exception
-
+            MsgBox("An error has occurred: " & ex.Message, MsgBoxStyle.Critical, "Error")
         End Try
     End Sub
 
     Private Sub ReloadResultsButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ReloadResultsButton.Click
-        On Error Resume Next
+        On Error GoTo LoadError
         DisplayDrawingSummary(DataGridView1)
+        Exit Sub
+LoadError:
+        MsgBox("An error has occurred: " & Err.Description, MsgBoxStyle.Critical, "Error")
     End Sub
 
     Private Sub PrintButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PrintButton.Click
@@ -258,12 +261,12 @@ Public Class DrawingSummary
                 Next cell
                 y_margin += maxheight
                 ' This is set before the page-full test so that the next page resumes at the row
-                ' after the last one drawn.
+                ' after the last one drawn. After the last row no page follows.
                 mRow = i + 1
 
                 'If we're past the bottom of the margin then we need to start printing on a new page
                 'Set HasMorePages = True and exit this sub
-                If y_margin + maxheight > e.MarginBounds.Bottom Then
+                If y_margin + maxheight > e.MarginBounds.Bottom And mRow < .RowCount Then
                     e.HasMorePages = True
                     newpage = True
                     Exit For

@@ -10,7 +10,7 @@ Public Class FluidsDBForm
             Dim file As FileInfo
             Dim filestring As String = (Application.StartupPath & "\UserDB\Fluids\")
             ' The list shows every *.fluid file in the folder. If the folder is missing, the
-            ' exception also skips the unit selection below, and the unit labels stay "-".
+            ' exception also skips the unit selection below and is shown.
             Dim Files As FileInfo() = dir.GetFiles("*.fluid")
             For Each file In Files
                 ListBox2.Items.Add(file.Name)
@@ -20,7 +20,7 @@ Public Class FluidsDBForm
             If SIUnits = True Then SIRadioButton2.Checked = True
             If USUnits = True Then USRadioButton1.Checked = True
         Catch ex As Exception
-            'do nothing
+            MsgBox("An error has occurred: " & ex.Message, MsgBoxStyle.Critical, "Error")
         End Try
 
     End Sub
@@ -92,7 +92,8 @@ Public Class FluidsDBForm
     ''' both the record key and the file name.
     ''' </summary>
     Private Sub AddButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles AddButton.Click
-        On Error Resume Next
+        ' A record that cannot be written is reported, and its ID is kept.
+        On Error GoTo SaveError
         Dim id As StreamWriter
         Dim path As String
         Dim path_begin As String = (Application.StartupPath & "\UserDB\Fluids\")
@@ -160,6 +161,9 @@ Public Class FluidsDBForm
             ' overwritten by accident.
             IDtxtFields.Clear()
         End If
+        Exit Sub
+SaveError:
+        MsgBox("An error has occurred: " & Err.Description, MsgBoxStyle.Critical, "Error")
     End Sub
 
     Private Sub DeleteButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles DeleteButton.Click

@@ -65,7 +65,7 @@ Module FunctionsModule
     '.......................................................................
     Public Function ImportCsvToDataGrid(ByVal dg As DataGridView, ByVal Fname As String)
 
-        Dim sr As New StreamReader(Fname, Encoding.ASCII)
+        Dim sr As New StreamReader(Fname, Encoding.UTF8)
         Dim lineNum As Integer = 0
         Dim line As String = ""
         While sr.Peek <> -1

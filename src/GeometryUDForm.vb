@@ -21,11 +21,13 @@ Public Class GeometryUDForm
             If SIUnits = True Then SIRadioButton2.Checked = True
             If USUnits = True Then USRadioButton1.Checked = True
         Catch ex As Exception
+            MsgBox("An error has occurred: " & ex.Message, MsgBoxStyle.Critical, "Error")
         End Try
     End Sub
 
     Private Sub AddButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles AddButton.Click
-        On Error Resume Next
+        ' A record that cannot be written is reported, and its ID is kept.
+        On Error GoTo SaveError
         If IDtxtFields.Text = Nothing Or IDtxtFields.Text = "" Then
             MsgBox("Please enter a file name under ID", MsgBoxStyle.Critical + MsgBoxStyle.OkOnly, "Error")
         Else
@@ -73,6 +75,9 @@ Public Class GeometryUDForm
             Next
             IDtxtFields.Clear()
         End If
+        Exit Sub
+SaveError:
+        MsgBox("An error has occurred: " & Err.Description, MsgBoxStyle.Critical, "Error")
     End Sub
 
     Private Sub DeleteButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles DeleteButton.Click
@@ -189,7 +194,7 @@ Public Class GeometryUDForm
         If CalculateTIDCheckBox.Checked = True Then
             Me.IDTextBox.Enabled = False
             Me.IDUnitLabel.Enabled = False
-            If (ThicknessTextBox.Text <> Nothing Or ThicknessTextBox.Text <> "") And (ODTextBox.Text <> Nothing Or ODTextBox.Text <> "") Then
+            If IsNumeric(ThicknessTextBox.Text) And IsNumeric(ODTextBox.Text) Then
                 T_thickness = CType(ThicknessTextBox.Text, Double)
                 T_Do = CType(ODTextBox.Text, Double)
                 T_Do = CType(ODTextBox.Text, Double)
@@ -213,6 +218,7 @@ Public Class GeometryUDForm
             Me.PitchTextBox.Enabled = False
             Me.PitchUnitLabel.Enabled = False
             Dim Dtube, Pt As Double
+            If Not IsNumeric(ODTextBox.Text) Then Exit Sub
             Dtube = CDbl(ODTextBox.Text)
             ' The pitch is taken as 1.5 times the outer diameter, for example OD 20 gives 30. It
             ' is computed only when the box is ticked and is not refreshed if OD changes

@@ -14,7 +14,7 @@ Module GlobalModule
     Public VerticalLayout As Boolean      'vertical layout selected
     Public HorizontalLayout As Boolean    'horizontal layout selected
     ''' <summary>
-    ''' Number of decimals FormatMyNumber uses for values of 1 or more.
+    ''' Default number of decimals for values of 1 or more.
     ''' </summary>
     Public N_decimal As Integer = 4       'Default N_decimal = 4, in "calculation form", the actual n_decimal will be define in clss properties of calculated variables
     'for saving purposes only
@@ -125,8 +125,8 @@ Module GlobalModule
         ' convert to a number throws here rather than formatting.
         If No > 1 Then
             ' Values above 1 use fixed decimals with regional digit grouping. For example, 1234.5
-            ' with N_decimal = 4 gives "1,234.5000" on a US locale.
-            Result = FormatNumber(No, N_decimal, TriState.UseDefault, TriState.UseDefault)
+            ' with n_dec = 4 gives "1,234.5000" on a US locale.
+            Result = FormatNumber(No, n_dec, TriState.UseDefault, TriState.UseDefault)
         ElseIf No < 1 Then
             ' Everything below 1, including 0 and negatives, goes to scientific form. For example,
             ' 0.5 gives "5.00E-01" and -20 gives "-2.00E+01".
@@ -134,7 +134,7 @@ Module GlobalModule
         Else
             ' Reached only when No equals exactly 1, which gives "1.0000" with the default of 4
             ' decimals.
-            Result = FormatNumber(No, N_decimal, TriState.UseDefault, TriState.UseDefault)
+            Result = FormatNumber(No, n_dec, TriState.UseDefault, TriState.UseDefault)
         End If
         Return Result
     End Function

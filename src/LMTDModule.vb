@@ -27,8 +27,8 @@ Module LMTDModule
             HotSide = "Shell Side"
             ColdSide = "Tube Side"
         Else
-            Hot_Side = "-"
-            Cold_Side = "-"
+            HotSide = "-"
+            ColdSide = "-"
         End If
         Return DetectHotColdSides
     End Function

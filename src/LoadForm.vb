@@ -40,7 +40,7 @@ Public Class LoadForm
                 Exit Sub
             Else
                 ' The list holds bare file names, so the full path is rebuilt from the default
-                ' save folder; any failure here is swallowed and the list is left as it was.
+                ' save folder; any failure here is shown and the list is left as it was.
                 File.Delete(Application.StartupPath & "\Saved_Cases\" & filename)
                 ' The list is reloaded from disk rather than the one item removed, so it matches
                 ' what the folder now holds.
@@ -56,6 +56,7 @@ Public Class LoadForm
                 Next
             End If
         Catch ex As Exception
+            MsgBox("An error has occurred: " & ex.Message, MsgBoxStyle.Critical, "Error")
         End Try
     End Sub
 

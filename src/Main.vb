@@ -46,7 +46,7 @@ Public Class Main
     End Sub
 
     Private Sub StartButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles StartButton.Click
-        ' Any exception ends the handler silently. The steps after the failing one, such as
+        ' Any exception ends the handler with a message. The steps after the failing one, such as
         ' showing InputForm, do not run.
         Try
             ' With a DropDownList style, Text stays empty until an item is picked. Each branch
@@ -169,7 +169,8 @@ Public Class Main
                     Dim CurrentNoCore As String = Application.StartupPath & "\Sims\No core tube"
                     Dim CurrentWithCore As String = Application.StartupPath & "\Sims\With core tube"
                     ' CopyFile without an overwrite argument throws if the target already exists.
-                    ' The empty Catch then skips the second copy and the Re/Pr and display steps.
+                    ' The Catch then shows the error, and the second copy and the Re/Pr and
+                    ' display steps are skipped.
                     My.Computer.FileSystem.CopyFile(SeletedItemNoCore, CurrentNoCore)
                     My.Computer.FileSystem.CopyFile(SeletedItemWithCore, CurrentWithCore)
                 Else
@@ -190,6 +191,7 @@ Public Class Main
 
             End If
         Catch ex As Exception
+            MsgBox("An error has occurred: " & ex.Message, MsgBoxStyle.Critical, "Error")
         End Try
 
     End Sub

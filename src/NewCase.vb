@@ -36,7 +36,7 @@ Module NewCase
 
             End Select
         Catch ex As Exception
-
+            MsgBox("An error has occurred: " & ex.Message, MsgBoxStyle.Critical, "Error")
         End Try
     End Function
 
@@ -65,7 +65,7 @@ Module NewCase
 
             Call ClearRuntimeVariables()
         Catch ex As Exception
-
+            MsgBox("An error has occurred: " & ex.Message, MsgBoxStyle.Critical, "Error")
         End Try
     End Function
 

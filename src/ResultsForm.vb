@@ -34,8 +34,8 @@ Public Class ResultsForm
 
     Private Sub ReloadResultsButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ReloadResultsButton.Click
 
-        ' Any failure below goes to the empty Catch. The rest of the styling is then skipped, and
-        ' DrawingSummary is not refreshed.
+        ' Any failure below goes to the Catch, which shows it. The rest of the styling is then
+        ' skipped, and DrawingSummary is not refreshed.
         Try
             If InputForm.SIRadioButton.Checked Then
                 SIUnits = True
@@ -120,7 +120,7 @@ Public Class ResultsForm
                     For i As Integer = 0 To .Rows.Count - 1
                         If .Rows(i).Cells(0).Value = "Tube Side" Then
                             .Rows(i).DefaultCellStyle.BackColor = Color.LightPink
-                            .Rows(i).DefaultCellStyle.Font = New Font(DataGridView1.Font, FontStyle.Bold)
+                            .Rows(i).Cells(0).Style.Font = New Font(DataGridView1.Font, FontStyle.Bold)
                         End If
                         If .Rows(i).Cells(0).Value = "Shell Side" Then
                             .Rows(i).DefaultCellStyle.BackColor = Color.LightSkyBlue
@@ -199,6 +199,7 @@ Public Class ResultsForm
             Call DisplayDrawingSummary(DrawingSummary.DataGridView1)
 
         Catch ex As Exception
+            MsgBox("An error has occurred: " & ex.Message, MsgBoxStyle.Critical, "Error")
         End Try
     End Sub
 
@@ -210,6 +211,7 @@ Public Class ResultsForm
         Try
             Call CopyDataGridViewToClipboard(Me.DataGridView1)
         Catch ex As Exception
+            MsgBox("An error has occurred: " & ex.Message, MsgBoxStyle.Critical, "Error")
         End Try
     End Sub
 
@@ -225,6 +227,7 @@ Public Class ResultsForm
 
             Call subExportDGVToCSV(FolderPath + "\" + FileName + ".csv", DataGridView1, False, ",")
         Catch ex As Exception
+            MsgBox("An error has occurred: " & ex.Message, MsgBoxStyle.Critical, "Error")
         End Try
     End Sub
 
@@ -475,12 +478,12 @@ Public Class ResultsForm
             End With
 
             ' The position advances before the page-bottom test, so the next page starts after the
-            ' row just drawn and nothing prints twice.
+            ' row just drawn and nothing prints twice. After the last row no page follows.
             Me.mRow = rowCounter + 1
 
             'controllo se sono arrivato al fondo pagina ne approfitto 
             'per cambiarla!
-            If (topMargin + maxCellHeight) > e.MarginBounds.Bottom Then
+            If (topMargin + maxCellHeight) > e.MarginBounds.Bottom And Me.mRow < table.RowCount Then
                 e.HasMorePages = True
                 ' The next PrintPage call will reserve its top band again before drawing rows.
                 Me.newpage = True

@@ -68,9 +68,7 @@ Module ResultsModule
 
     Function DisplayDrawingSummary(ByVal dg As DataGridView)
 
-        ' Any failing load, such as a missing file, is skipped silently and the next statement
-        ' still runs, so the grid can end up empty or only partly filled.
-        On Error Resume Next
+        ' Any failing load, such as a missing file, goes to the caller, which shows it.
         dg.ColumnCount = 3
         dg.Rows.Clear()
 

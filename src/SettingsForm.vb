@@ -1,6 +1,6 @@
 Public Class SettingsForm
     Private Sub SaveButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SaveButton.Click
-        On Error Resume Next
+        On Error GoTo SaveError
         Dim settings As System.IO.StreamWriter
         ' CreateText replaces any existing settings.dat.
         settings = System.IO.File.CreateText(Application.StartupPath & "\" & "settings.dat")
@@ -18,6 +18,9 @@ Public Class SettingsForm
         settings.Close()
         MsgBox("Settings Saved!", MsgBoxStyle.Information)
         Me.Close()
+        Exit Sub
+SaveError:
+        MsgBox("An error has occurred: " & Err.Description, MsgBoxStyle.Critical, "Error")
     End Sub
 
     Private Sub SettingsForm_Load(sender As Object, e As EventArgs) Handles MyBase.Load
@@ -25,7 +28,8 @@ Public Class SettingsForm
         Me.MdiParent = SoftwareMainForm
         Dim settings As System.IO.StreamReader
         If System.IO.File.Exists(Application.StartupPath & "\settings.dat") Then
-            On Error Resume Next
+            ' A file that cannot be read ends the reading with a message.
+            On Error GoTo ReadError
             settings = System.IO.File.OpenText(Application.StartupPath & "\" & "\settings.dat")
             ' Each pass reads six lines in the order SaveButton_Click writes them: SI, US,
             ' DegreesC or "-", path, 32-bit, 64-bit.
@@ -51,7 +55,7 @@ Public Class SettingsForm
                 Else
                     DegreesC = False
                 End If
-                PathTextBox.Text = settings.ReadLine
+                Dim savedPath As String = settings.ReadLine
                 Dim bit32 As String
                 bit32 = settings.ReadLine
                 If bit32 = "True" Then
@@ -62,16 +66,21 @@ Public Class SettingsForm
                 If bit64 = "True" Then
                     RadioButton2.Checked = True
                 End If
+                ' Checking a bit button above puts its default path in the box, so the saved
+                ' path is shown after it.
+                PathTextBox.Text = savedPath
             Loop
             settings.Close()
         End If
+        Exit Sub
+ReadError:
+        MsgBox("An error has occurred: " & Err.Description, MsgBoxStyle.Critical, "Error")
     End Sub
     Private Sub Button1_Click(sender As Object, e As EventArgs) Handles Button1.Click
         On Error Resume Next
         OpenFileDialog1.Filter = "Executable EXE File (*.EXE)|*.EXE|All Files (*.*)|*.*"
         OpenFileDialog1.InitialDirectory = Application.StartupPath
-        OpenFileDialog1.ShowDialog()
-        PathTextBox.Text = OpenFileDialog1.FileName
+        If OpenFileDialog1.ShowDialog() = DialogResult.OK Then PathTextBox.Text = OpenFileDialog1.FileName
     End Sub
     Private Sub RadioButton1_CheckedChanged(sender As Object, e As EventArgs) Handles RadioButton1.CheckedChanged
         Try
@@ -82,16 +91,20 @@ Public Class SettingsForm
             writer.WriteLine(PathTextBox.Text)
             writer.Close()
         Catch ex As Exception
-
+            MsgBox("An error has occurred: " & ex.Message, MsgBoxStyle.Critical, "Error")
         End Try
 
     End Sub
 
     Private Sub RadioButton2_CheckedChanged(sender As Object, e As EventArgs) Handles RadioButton2.CheckedChanged
-        PathTextBox.Text = "C:\Program Files (x86)\garretor\DBDEMO\Property database Demo.exe"
-        Dim writer As New System.IO.StreamWriter(Application.StartupPath & "\" & "dblocation.txt")
-        writer.WriteLine(PathTextBox.Text)
-        writer.Close()
+        Try
+            PathTextBox.Text = "C:\Program Files (x86)\garretor\DBDEMO\Property database Demo.exe"
+            Dim writer As New System.IO.StreamWriter(Application.StartupPath & "\" & "dblocation.txt")
+            writer.WriteLine(PathTextBox.Text)
+            writer.Close()
+        Catch ex As Exception
+            MsgBox("An error has occurred: " & ex.Message, MsgBoxStyle.Critical, "Error")
+        End Try
     End Sub
 
     Private Sub CloseButton_Click(sender As Object, e As EventArgs) Handles CloseButton.Click
@@ -100,15 +113,15 @@ Public Class SettingsForm
     End Sub
 
     Private Sub SiRadioButton_CheckedChanged(sender As Object, e As EventArgs) Handles SiRadioButton.CheckedChanged
-        ' The unit flags are set only while both are False, so only the first choice changes them.
-        If SIUnits = False And USUnits = False Then
+        ' The unit flags follow the button that becomes checked.
+        If SiRadioButton.Checked Then
             SIUnits = True
             USUnits = False
         End If
     End Sub
 
     Private Sub UsRadioButton_CheckedChanged(sender As Object, e As EventArgs) Handles UsRadioButton.CheckedChanged
-        If SIUnits = False And USUnits = False Then
+        If UsRadioButton.Checked Then
             SIUnits = False
             USUnits = True
         End If

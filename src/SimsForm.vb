@@ -13,7 +13,8 @@ Public Class SimsForm
     End Sub
 
     Private Sub CasesListBox_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CasesListBox.SelectedIndexChanged
-        On Error Resume Next
+        ' A case file that cannot be loaded is reported instead of announced as loaded.
+        On Error GoTo LoadError
         If CasesListBox.Items.Count > 0 Then
             ' List entries are bare file names from the Sims folder, so the text gives the file
             ' path.
@@ -33,6 +34,9 @@ Public Class SimsForm
                 Exit Sub
             End If
         End If
+        Exit Sub
+LoadError:
+        MsgBox("An error has occurred: " & Err.Description, MsgBoxStyle.Critical, "Error")
     End Sub
 
     Private Sub CloseButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CloseButton.Click

@@ -100,7 +100,8 @@ Public Class SoftwareMainForm
     End Sub
 
     Private Sub AutoSaveButton_Click(sender As Object, e As EventArgs) Handles AutoSaveButton.Click
-        On Error Resume Next
+        ' A file that cannot be written is reported instead of announced as saved.
+        On Error GoTo SaveError
         If AutoSave = True Then
             ' With AutoSave on but no location, the click does nothing and shows no message.
             If AutoSaveLocation IsNot Nothing Then
@@ -121,6 +122,9 @@ Public Class SoftwareMainForm
             SaveForm.PathTextBox.Text = ""
             SaveForm.filenameTextBox.Text = ""
         End If
+        Exit Sub
+SaveError:
+        MsgBox("An error has occurred: " & Err.Description, MsgBoxStyle.Critical, "Save")
     End Sub
 
     ''' <summary>

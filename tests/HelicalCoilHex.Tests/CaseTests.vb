@@ -35,9 +35,10 @@ Public Class CaseTests
                        HelicalCoilHex.DegreesC = True
                        Ui.Click(Forms.SoftwareMainForm.SettingsButton)
                        Forms.SettingsForm.RadioButton1.Checked = True
-                       Dim path32 = Forms.SettingsForm.PathTextBox.Text
+                       Dim own = "/opt/properties/database"
+                       Forms.SettingsForm.PathTextBox.Text = own
                        Ui.Click(Forms.SettingsForm.SaveButton)
-                       Assert.Equal({"True", "False", "True", path32, "True", "False"}, File.ReadAllLines(settings))
+                       Assert.Equal({"True", "False", "True", own, "True", "False"}, File.ReadAllLines(settings))
 
                        HelicalCoilHex.SIUnits = False
                        HelicalCoilHex.DegreesC = False
@@ -47,7 +48,22 @@ Public Class CaseTests
                        Assert.True(HelicalCoilHex.DegreesC)
                        Ui.Click(Forms.SoftwareMainForm.SettingsButton)
                        Assert.True(Forms.SettingsForm.RadioButton1.Checked)
-                       Assert.Equal(path32, Forms.SettingsForm.PathTextBox.Text)
+                       Assert.Equal(own, Forms.SettingsForm.PathTextBox.Text)
+
+                       ' Picking US units sets them, and they are saved without a Celsius line.
+                       Forms.SettingsForm.UsRadioButton.Checked = True
+                       Assert.True(HelicalCoilHex.USUnits And Not HelicalCoilHex.SIUnits)
+                       Ui.Click(Forms.SettingsForm.SaveButton)
+                       Assert.Equal({"False", "True", "-"}, File.ReadAllLines(settings).Take(3))
+
+                       ' A settings file that cannot be read or written is reported.
+                       Using File.Open(settings, FileMode.Open, FileAccess.Read, FileShare.None)
+                           Ui.Click(Forms.SoftwareMainForm.SettingsButton)
+                           Assert.StartsWith("An error has occurred: ", Messages.Last())
+                           Messages.Clear()
+                           Ui.Click(Forms.SettingsForm.SaveButton)
+                           Assert.StartsWith("An error has occurred: ", Messages.Single())
+                       End Using
                    End Sub)
         Finally
             File.Delete(settings)

@@ -32,6 +32,7 @@ Public Class ChartTests
                    Ui.Click(plot)
                    Assert.Equal({60.0, 100.0}, Forms.ChartForm.Chart1.Series(1).Points.Select(Function(p) p.YValues(0)))
                    Assert.Equal(Drawing.Color.Red, Forms.ChartForm.Chart1.Series(1).Color)
+                   Assert.Equal("Hot Side Profile", Forms.ChartForm.Chart1.Series(1).Name)
                    Assert.DoesNotContain(Log(), Function(m) m.StartsWith("WARNING"))
 
                    Temperatures("100", "60", "", "80")

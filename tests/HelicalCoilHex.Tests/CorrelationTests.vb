@@ -65,6 +65,12 @@ Public Class CorrelationTests
                        Ui.Click(input.refreshShellUserNuPictureBox)
                        Assert.Equal({"Both three"}, Names(input.SCorr2DataGridView))
                        Assert.Equal({"Tube two", "Both three"}, Names(input.TCorr2DataGridView))
+
+                       ' A file that cannot be written is reported, not announced as saved.
+                       Using File.Open(nudata, FileMode.Open, FileAccess.Read, FileShare.None)
+                           Ui.Click(f.SaveButton)
+                       End Using
+                       Assert.StartsWith("An error has occurred: ", Messages.Last())
                    End Sub)
         Finally
             File.Delete(nudata)

@@ -36,6 +36,12 @@ Public Class DatabaseTests
                    Ui.Click(db.DeleteButton)
                    Assert.False(File.Exists(record))
                    Assert.Empty(db.ListBox2.Items.Cast(Of String).Where(Function(i) i = "test fluid.fluid"))
+
+                   ' An ID that cannot be a file name is reported and kept.
+                   db.IDtxtFields.Text = "glycol 30/70"
+                   Ui.Click(db.AddButton)
+                   Assert.StartsWith("An error has occurred: ", Messages.Last())
+                   Assert.Equal("glycol 30/70", db.IDtxtFields.Text)
                End Sub)
     End Sub
 
@@ -54,6 +60,14 @@ Public Class DatabaseTests
                    db.TubeSpiralPitchCalculateCheckBox.Checked = False
                    db.TubeSpiralPitchCalculateCheckBox.Checked = True
                    Assert.Equal("37.5000", db.PitchTextBox.Text)
+                   ' A diameter that is not a number gives no inner diameter.
+                   db.ODTextBox.Text = "25 mm"
+                   db.CalculateTIDCheckBox.Checked = False
+                   db.CalculateTIDCheckBox.Checked = True
+                   Assert.Equal("", db.IDTextBox.Text)
+                   db.ODTextBox.Text = "25"
+                   db.CalculateTIDCheckBox.Checked = False
+                   db.CalculateTIDCheckBox.Checked = True
 
                    db.IDtxtFields.Text = "test coil"
                    Ui.Click(db.AddButton)
@@ -65,6 +79,11 @@ Public Class DatabaseTests
                    Assert.Equal("mm", db.ODUnitLabel.Text)
                    Ui.Click(db.DeleteButton)
                    Assert.False(File.Exists(record))
+
+                   db.IDtxtFields.Text = "coil 1/2"
+                   Ui.Click(db.AddButton)
+                   Assert.StartsWith("An error has occurred: ", Messages.Last())
+                   Assert.Equal("coil 1/2", db.IDtxtFields.Text)
                End Sub)
     End Sub
 

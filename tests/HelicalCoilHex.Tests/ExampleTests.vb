@@ -28,15 +28,30 @@ Public Class ExampleTests
                    Assert.True(summary.s_Vert1_PictureBox.Visible)
                    Assert.False(summary.s_Vert2_PictureBox.Visible)
                    Assert.Equal("38.1000", summary.DataGridView1.Rows(0).Cells(1).Value)
+
+                   ' An input that is not a number stops the results with a message.
+                   input.ShellMassFlowTextBox.Text = "7400 kg/h"
+                   Ui.Click(input.ResultButton)
+                   Assert.StartsWith("An error has occurred: ", Messages.Single())
                End Sub)
     End Sub
 
     <Fact>
-    Public Sub StartWithoutAnExampleAsksForOne()
+    Public Sub StartWithoutAnExampleOrItsFileSaysSo()
+        Dim example = Path.Combine(Application.StartupPath, "ex2", "ex2.hchex")
         Ui.Run(Sub()
                    Forms.Main.ExampleSelectComboBox.SelectedIndex = -1
                    Ui.Click(Forms.Main.StartButton)
                    Assert.Equal("Please Select and example", Messages.Single())
+
+                   File.Move(example, example & ".moved")
+                   Try
+                       Ui.StartExample("Example 2 - ENGLISH UNITS")
+                   Finally
+                       File.Move(example & ".moved", example)
+                   End Try
+                   Assert.StartsWith("An error has occurred: ", Messages.Last())
+                   Assert.False(Forms.InputForm.Visible)
                End Sub)
     End Sub
 
@@ -59,6 +74,12 @@ Public Class ExampleTests
                    Assert.Equal("Case ID", picked.Cells(0).Value)
                    Assert.True(picked.Cells(1).Selected)
                    Assert.Equal(Color.Bisque, picked.DefaultCellStyle.BackColor)
+
+                   ' A case whose file is gone is reported, not announced as loaded.
+                   File.Delete(Path.Combine(Application.StartupPath, "Sims", "With core tube"))
+                   sims.CasesListBox.Text = "With core tube"
+                   Assert.StartsWith("An error has occurred: ", Messages.Single())
+                   Assert.DoesNotContain("With core tube", sims.msgLabel.Text)
                End Sub)
     End Sub
 

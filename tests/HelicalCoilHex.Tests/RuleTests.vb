@@ -15,6 +15,8 @@ Public Class RuleTests
         HelicalCoilHex.Hot_Side = "Shell Side"
         HelicalCoilHex.Detect_Hot_Cold_Sides(50, 50, 50, 50, HelicalCoilHex.Hot_Side, HelicalCoilHex.Cold_Side)
         Assert.Equal({"-", "-"}, {HelicalCoilHex.Hot_Side, HelicalCoilHex.Cold_Side})
+        HelicalCoilHex.Detect_Hot_Cold_Sides(50, 50, 50, 50, hot, cold)
+        Assert.Equal({"-", "-"}, {hot, cold})
     End Sub
 
     <Fact>
@@ -55,6 +57,16 @@ Public Class RuleTests
                    Dim copied = Clipboard.GetText().Split({Environment.NewLine}, StringSplitOptions.None)
                    Assert.Equal({"Variable" & vbTab & "Value" & vbTab & "Unit", "OD" & vbTab & "38.1000" & vbTab & "mm"}, copied.Take(2))
                End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub ResultFilesAreReadAsUtf8AfterTheirHeaderLine()
+        Dim file = Path.GetTempFileName()
+        IO.File.WriteAllText(file, "Variable,Value,Unit" & vbLf & "Température,20,°C" & vbLf)
+        Dim grid As New DataGridView With {.ColumnCount = 3}
+        HelicalCoilHex.ImportCsvToDataGrid(grid, file)
+        IO.File.Delete(file)
+        Assert.Equal({"Température", "20", "°C"}, grid.Rows(0).Cells.Cast(Of DataGridViewCell).Select(Function(c) CStr(c.Value)))
     End Sub
 
 End Class

@@ -24,6 +24,17 @@ Public Class SaveTests
                    Ui.Click(Forms.SoftwareMainForm.AutoSaveButton)
                    Assert.Contains("Thermal oil", File.ReadAllText(saved))
                    File.Delete(saved)
+
+                   ' Saved to a folder that is gone since, auto-save says it failed.
+                   Dim folder = Path.Combine(Path.GetTempPath(), "hchex removed folder")
+                   Directory.CreateDirectory(folder)
+                   Ui.Click(Forms.SoftwareMainForm.SaveButton)
+                   Forms.SaveForm.PathTextBox.Text = folder
+                   Forms.SaveForm.filenameTextBox.Text = "elsewhere"
+                   Ui.Click(Forms.SaveForm.SaveButton)
+                   Directory.Delete(folder, True)
+                   Ui.Click(Forms.SoftwareMainForm.AutoSaveButton)
+                   Assert.StartsWith("An error has occurred: ", Messages.Last())
                End Sub)
     End Sub
 

@@ -45,7 +45,7 @@ Public Class StartTests
             Ui.Run(Sub()
                        Forms.SoftwareMainForm.CheckVersionHistoryToolStripMenuItem.PerformClick()
                        Dim check = Forms.CheckForUpdateForm
-                       served = Application.ProductVersion
+                       served = Application.ProductVersion & vbLf
                        Ui.Click(check.CheckButton)
                        Assert.Equal("You have the Latest version!", check.MessageLabel.Text)
                        Assert.Contains("v1 first release", check.HistoryTextBox.Text)
