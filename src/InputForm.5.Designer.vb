@@ -1,4 +1,0 @@
-Partial Class InputForm
-    Inherits System.Windows.Forms.Form
-
-End Class
