@@ -1,4 +1,4 @@
-Imports FSerializor.FSerialize
+Imports FSerializor.FormSerialisor
 
 Module CalcsModule
 

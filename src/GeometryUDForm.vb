@@ -1,4 +1,4 @@
-Imports FSerializor.Serializer
+Imports FSerializor.FormSerialisor
 Imports System.IO
 Imports System.Data.SqlClient
 
