@@ -4,7 +4,7 @@
 ''' </summary>
 Public Class CheckForUpdateForm
 
-    Private Sub Form1_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+    Private Sub CheckForUpdateForm_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         Try
             ' If this throws, the catch skips the label setup below.
             Me.MdiParent = My.Forms.SoftwareMainForm

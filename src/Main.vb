@@ -1,6 +1,6 @@
 Imports System.IO
 Public Class Main
-    Private Sub Form1_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub Main_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
         ' Any failing statement is skipped and the next one runs, so a missing, locked or
         ' malformed settings file never stops the form from loading.
         On Error Resume Next
@@ -214,7 +214,7 @@ Public Class Main
         End Try
     End Sub
 
-    Private Sub Label1_Click(sender As Object, e As EventArgs) Handles LinkLabel3.LinkClicked
+    Private Sub LinkLabel3_LinkClicked(sender As Object, e As LinkLabelLinkClickedEventArgs) Handles LinkLabel3.LinkClicked
         On Error Resume Next
         System.Diagnostics.Process.Start("https://www.vendor-products.example")
     End Sub

@@ -17,7 +17,7 @@ Public Class SoftwareMainForm
         Catch ex As Exception
         End Try
     End Sub
-    Private Sub ExitToolsStripMenuItem_Click(sender As Object, e As EventArgs) Handles ExitToolStripMenuItem.Click, ExitButton.Click
+    Private Sub ExitToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles ExitToolStripMenuItem.Click, ExitButton.Click
         On Error Resume Next
         ' Answering No leaves the application running.
         If MsgBox("Are you sure you want to exit this software?", MsgBoxStyle.Question + MsgBoxStyle.YesNo, "Exit Software") = vbYes Then
