@@ -109,15 +109,15 @@ Public Class ChartForm
             Chart1.Titles(0).Font = New Font("Microsoft Sans Serif", 12, FontStyle.Bold)
             Chart1.Titles(0).ForeColor = Color.Purple
 
-            Dim seriesC As New System.Windows.Forms.DataVisualization.Charting.Series
-            Dim seriesH As New System.Windows.Forms.DataVisualization.Charting.Series
+            Dim seriesShell As New System.Windows.Forms.DataVisualization.Charting.Series
+            Dim seriesTube As New System.Windows.Forms.DataVisualization.Charting.Series
 
-            seriesC.Name = "Cold Side Profile"
-            seriesH.Name = "Hot Side Profile"
-            ' seriesH draws the tube side, so the names swap when the shell side is the hot one.
+            seriesShell.Name = "Cold Side Profile"
+            seriesTube.Name = "Hot Side Profile"
+            ' The names swap when the shell side is the hot one.
             If Hot_Side = "Shell Side" Then
-                seriesC.Name = "Hot Side Profile"
-                seriesH.Name = "Cold Side Profile"
+                seriesShell.Name = "Hot Side Profile"
+                seriesTube.Name = "Cold Side Profile"
             End If
 
             ' The axes are replaced before their limits are set, as a new axis drops them.
@@ -133,8 +133,8 @@ Public Class ChartForm
             Chart1.ChartAreas(0).AxisX.Minimum = 0
             Chart1.ChartAreas(0).AxisX.Maximum = 100
 
-            seriesC.ChartType = System.Windows.Forms.DataVisualization.Charting.SeriesChartType.Line
-            seriesH.ChartType = System.Windows.Forms.DataVisualization.Charting.SeriesChartType.Line
+            seriesShell.ChartType = System.Windows.Forms.DataVisualization.Charting.SeriesChartType.Line
+            seriesTube.ChartType = System.Windows.Forms.DataVisualization.Charting.SeriesChartType.Line
 
             Chart1.ChartAreas("ChartArea1").AxisY.IsMarginVisible = False
 
@@ -152,11 +152,11 @@ Public Class ChartForm
 
             Chart1.ChartAreas("ChartArea1").AxisY2.LabelStyle.Enabled = True
 
-            ' Adding seriesH first makes Series(0) the tube-side line and Series(1) the shell-side
+            ' Adding seriesTube first makes Series(0) the tube-side line and Series(1) the shell-side
             ' line. Which one is hot is shown by their names and by the colours set further down.
-            Chart1.Series.Add(seriesH)
+            Chart1.Series.Add(seriesTube)
 
-            Chart1.Series.Add(seriesC)
+            Chart1.Series.Add(seriesShell)
 
             Chart1.Series(0).IsValueShownAsLabel = True
             Chart1.Series(0).BorderWidth = 3

@@ -24,8 +24,8 @@ Public Class CheckForUpdateForm
 
     Private Sub CheckButton_Click(sender As Object, e As EventArgs) Handles CheckButton.Click
         Try
-            Dim FileHistorylocation As String = ""
-            Dim FileHistory As String = ""
+            Dim FileVersionLocation As String = ""
+            Dim FileHistoryLocation As String = ""
             Dim versionInfo As String = "vhistlocation.txt" 'This file must be in the application's startup folder
             MessageLabel.Text = ""
             HistoryTextBox.Text = ""
@@ -34,14 +34,14 @@ Public Class CheckForUpdateForm
             ' Lines come in pairs: version address, then history address. Only the last pair is
             ' kept; with an odd line count the history address is Nothing and Create throws.
             While readerProperties.Peek <> -1
-                FileHistorylocation = readerProperties.ReadLine
-                FileHistory = readerProperties.ReadLine
+                FileVersionLocation = readerProperties.ReadLine
+                FileHistoryLocation = readerProperties.ReadLine
             End While
             readerProperties.Close()
 
             'First Check version ================================================
-            Dim remoteFile As System.Net.HttpWebRequest = DirectCast(System.Net.WebRequest.Create(FileHistorylocation), System.Net.HttpWebRequest)
-            Dim remoteFileHistory As System.Net.HttpWebRequest = DirectCast(System.Net.WebRequest.Create(FileHistory), System.Net.HttpWebRequest)
+            Dim remoteFile As System.Net.HttpWebRequest = DirectCast(System.Net.WebRequest.Create(FileVersionLocation), System.Net.HttpWebRequest)
+            Dim remoteFileHistory As System.Net.HttpWebRequest = DirectCast(System.Net.WebRequest.Create(FileHistoryLocation), System.Net.HttpWebRequest)
 
             ' Both responses are fetched before anything is shown, so any network error lands in
             ' the catch, which shows it, with the labels left empty.

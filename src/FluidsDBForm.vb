@@ -94,7 +94,7 @@ Public Class FluidsDBForm
     Private Sub AddButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles AddButton.Click
         ' A record that cannot be written is reported, and its ID is kept.
         On Error GoTo SaveError
-        Dim id As StreamWriter
+        Dim writer As StreamWriter
         Dim path As String
         Dim path_begin As String = (Application.StartupPath & "\UserDB\Fluids\")
         Dim path_end As String = Nothing
@@ -117,34 +117,34 @@ Public Class FluidsDBForm
                 End If
             End If
 
-            id = System.IO.File.CreateText(path)
+            writer = System.IO.File.CreateText(path)
 
             ' The line order written here must match the read order in
             ' ListBox2_SelectedIndexChanged, sixteen lines in all. Booleans are written as "True"
             ' or "False", and the reader tests for "True".
-            id.WriteLine(IDtxtFields.Text)
-            id.WriteLine(SIRadioButton2.Checked)
-            id.WriteLine(USRadioButton1.Checked)
+            writer.WriteLine(IDtxtFields.Text)
+            writer.WriteLine(SIRadioButton2.Checked)
+            writer.WriteLine(USRadioButton1.Checked)
 
-            id.WriteLine(InletTemptxtFields.Text)
-            id.WriteLine(SpecificHeattxtFields.Text)
-            id.WriteLine(ViscocitytxtFields.Text)
-            id.WriteLine(DensitytxtFields.Text)
-            id.WriteLine(FoulingFactortxtFields.Text)
-            id.WriteLine(NametxtFields.Text)
-            id.WriteLine(OutletTemptxtFields.Text)
-            id.WriteLine(ThermalConductivitytxtFields.Text)
-            id.WriteLine(ViscocityWalltxtFields.Text)
-            id.WriteLine(PrandtlNotxtFields.Text)
+            writer.WriteLine(InletTemptxtFields.Text)
+            writer.WriteLine(SpecificHeattxtFields.Text)
+            writer.WriteLine(ViscocitytxtFields.Text)
+            writer.WriteLine(DensitytxtFields.Text)
+            writer.WriteLine(FoulingFactortxtFields.Text)
+            writer.WriteLine(NametxtFields.Text)
+            writer.WriteLine(OutletTemptxtFields.Text)
+            writer.WriteLine(ThermalConductivitytxtFields.Text)
+            writer.WriteLine(ViscocityWalltxtFields.Text)
+            writer.WriteLine(PrandtlNotxtFields.Text)
 
-            id.WriteLine(MassFlowRateTextBox.Text)
-            id.WriteLine(LatentHtTextBox.Text)
+            writer.WriteLine(MassFlowRateTextBox.Text)
+            writer.WriteLine(LatentHtTextBox.Text)
 
             ' The temperature unit goes last so that the reader sets it after the unit radio
             ' buttons.
-            id.WriteLine(TemperatureComboBox.Text)
+            writer.WriteLine(TemperatureComboBox.Text)
 
-            id.Close()
+            writer.Close()
 
 
             'refresh ListBox2
@@ -252,50 +252,50 @@ SaveError:
 
     Private Sub ListBox2_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ListBox2.SelectedIndexChanged
         On Error Resume Next
-        Dim value As StreamReader
+        Dim reader As StreamReader
         Dim path_begin As String = Application.StartupPath
         Dim path_middle As String = ListBox2.SelectedItem
-        value = File.OpenText(path_begin + "\UserDB\Fluids\" + path_middle)
+        reader = File.OpenText(path_begin + "\UserDB\Fluids\" + path_middle)
 
 
-        Dim tempoune As String
-        Dim temptwo As String
+        Dim SIFlag As String
+        Dim USFlag As String
 
         ' Reads one record only, because of Exit While. An empty file leaves every field as it
         ' was.
-        While (value.Peek <> -1)
+        While (reader.Peek <> -1)
 
-            IDtxtFields.Text = value.ReadLine
-            tempoune = value.ReadLine
+            IDtxtFields.Text = reader.ReadLine
+            SIFlag = reader.ReadLine
             ' Checking a radio button runs its CheckedChanged handler, which sets the global unit
             ' flags and resets the unit labels and the temperature list.
-            If tempoune = "True" Then : SIRadioButton2.Checked = True
+            If SIFlag = "True" Then : SIRadioButton2.Checked = True
                 USRadioButton1.Checked = False
             End If
-            temptwo = value.ReadLine
-            If temptwo = "True" Then : SIRadioButton2.Checked = False
+            USFlag = reader.ReadLine
+            If USFlag = "True" Then : SIRadioButton2.Checked = False
                 USRadioButton1.Checked = True
             End If
-            InletTemptxtFields.Text = value.ReadLine
-            SpecificHeattxtFields.Text = value.ReadLine
-            ViscocitytxtFields.Text = value.ReadLine
-            DensitytxtFields.Text = value.ReadLine
-            FoulingFactortxtFields.Text = value.ReadLine
-            NametxtFields.Text = value.ReadLine
-            OutletTemptxtFields.Text = value.ReadLine
-            ThermalConductivitytxtFields.Text = value.ReadLine
-            ViscocityWalltxtFields.Text = value.ReadLine
-            PrandtlNotxtFields.Text = value.ReadLine
-            MassFlowRateTextBox.Text = value.ReadLine
-            LatentHtTextBox.Text = value.ReadLine
+            InletTemptxtFields.Text = reader.ReadLine
+            SpecificHeattxtFields.Text = reader.ReadLine
+            ViscocitytxtFields.Text = reader.ReadLine
+            DensitytxtFields.Text = reader.ReadLine
+            FoulingFactortxtFields.Text = reader.ReadLine
+            NametxtFields.Text = reader.ReadLine
+            OutletTemptxtFields.Text = reader.ReadLine
+            ThermalConductivitytxtFields.Text = reader.ReadLine
+            ViscocityWalltxtFields.Text = reader.ReadLine
+            PrandtlNotxtFields.Text = reader.ReadLine
+            MassFlowRateTextBox.Text = reader.ReadLine
+            LatentHtTextBox.Text = reader.ReadLine
             ' This must come after the radio buttons are set, because their handlers clear the
             ' list and set a default unit. In a DropDownList, the text only takes if it matches an
             ' item: 'C or 'K in SI, 'F in US.
-            TemperatureComboBox.Text = value.ReadLine
+            TemperatureComboBox.Text = reader.ReadLine
             Exit While
         End While
 
-        value.Close()
+        reader.Close()
 
     End Sub
 

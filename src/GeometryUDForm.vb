@@ -85,9 +85,9 @@ SaveError:
             If Me.ListBox2.SelectedIndex = -1 Then
                 MsgBox("Please select a Tube ID to delete", MsgBoxStyle.Critical + MsgBoxStyle.OkOnly, "Error")
             Else
-                Dim internalite As String = CType(Me.ListBox2.SelectedItem, String)
+                Dim selectedFile As String = CType(Me.ListBox2.SelectedItem, String)
                 If MsgBox("Are you sure you want to delete the selected ID?", MsgBoxStyle.Question + MsgBoxStyle.YesNo) = MsgBoxResult.Yes Then
-                    IO.File.Delete(Application.StartupPath & "\UserDB\Geo\" & internalite)
+                    IO.File.Delete(Application.StartupPath & "\UserDB\Geo\" & selectedFile)
                     Me.ListBox2.Items.Clear()
                     Dim userdatabase As New DirectoryInfo(Application.StartupPath & "\UserDB\Geo\")
                     Dim dbFILES As FileInfo
@@ -235,45 +235,45 @@ SaveError:
     Private Sub ListBox2_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ListBox2.SelectedIndexChanged
         On Error Resume Next
         'Load user database from file .geo which stores data in plain text (implementation of user database)
-        Dim lecteurdb As StreamReader
-        Dim chemin As String = Application.StartupPath
+        Dim reader As StreamReader
+        Dim startupPath As String = Application.StartupPath
         Dim dbFILE As String = CType(Me.ListBox2.SelectedItem, String)
-        lecteurdb = IO.File.OpenText(chemin & "\UserDB\Geo\" & dbFILE)
+        reader = IO.File.OpenText(startupPath & "\UserDB\Geo\" & dbFILE)
         ' Only the first record is read. Exit While stops after one pass, and an empty file leaves
         ' the form untouched.
-        While lecteurdb.Peek <> -1
+        While reader.Peek <> -1
 
-            Me.IDtxtFields.Text = lecteurdb.ReadLine
-            Dim SI_US_read As String
-            SI_US_read = lecteurdb.ReadLine
+            Me.IDtxtFields.Text = reader.ReadLine
+            Dim SIFlag As String
+            SIFlag = reader.ReadLine
             ' The SI line is checked before the US line, so if a file holds "True" on both, US
             ' wins. If neither is "True", the current unit selection stays as it is.
-            If SI_US_read = "True" Then
+            If SIFlag = "True" Then
                 ' Setting Checked raises the unit handlers, so the unit labels follow the loaded
                 ' record.
                 SIRadioButton2.Checked = True
                 USRadioButton1.Checked = False
             End If
             'US Units
-            Dim MySI_US_read As String
-            MySI_US_read = lecteurdb.ReadLine
-            If MySI_US_read = "True" Then
+            Dim USFlag As String
+            USFlag = reader.ReadLine
+            If USFlag = "True" Then
                 SIRadioButton2.Checked = False
                 USRadioButton1.Checked = True
             End If
 
-            Me.ODTextBox.Text = lecteurdb.ReadLine
-            Me.ThicknessTextBox.Text = lecteurdb.ReadLine
-            Me.IDTextBox.Text = lecteurdb.ReadLine
-            Me.PitchTextBox.Text = lecteurdb.ReadLine
-            Me.DHTextBox.Text = lecteurdb.ReadLine
-            Me.DKTextBox.Text = lecteurdb.ReadLine
-            Me.InsideDOuterCylTextBox.Text = lecteurdb.ReadLine
-            Me.SpiralTotalTubeLengthTextBox.Text = lecteurdb.ReadLine
-            Me.NumberofTurnsTextBox.Text = lecteurdb.ReadLine
+            Me.ODTextBox.Text = reader.ReadLine
+            Me.ThicknessTextBox.Text = reader.ReadLine
+            Me.IDTextBox.Text = reader.ReadLine
+            Me.PitchTextBox.Text = reader.ReadLine
+            Me.DHTextBox.Text = reader.ReadLine
+            Me.DKTextBox.Text = reader.ReadLine
+            Me.InsideDOuterCylTextBox.Text = reader.ReadLine
+            Me.SpiralTotalTubeLengthTextBox.Text = reader.ReadLine
+            Me.NumberofTurnsTextBox.Text = reader.ReadLine
             Exit While
         End While
-        lecteurdb.Close()
+        reader.Close()
     End Sub
 
 End Class
