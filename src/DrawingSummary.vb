@@ -34,7 +34,7 @@ Public Class DrawingSummary
             fpath = Environment.GetFolderPath(Environment.SpecialFolder.DesktopDirectory)
             ' rand.Next(1, 999) returns 1 to 998, so a new export can get the same name as an
             ' earlier one.
-            fname = "HCHex Geometry - " & CStr(rand.Next(1, 999))
+            fname = "HCHex Geometry - " & rand.Next(1, 999)
             Call subExportDGVToCSV(fpath & "\" & fname & ".csv", DataGridView1, False, ",")
 
         Catch ex As Exception

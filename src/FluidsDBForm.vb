@@ -8,7 +8,6 @@ Public Class FluidsDBForm
             ListBox2.Items.Clear()
             Dim dir As New DirectoryInfo(Application.StartupPath & "\UserDB\Fluids\")
             Dim file As FileInfo
-            Dim filestring As String = (Application.StartupPath & "\UserDB\Fluids\")
             ' The list shows every *.fluid file in the folder. If the folder is missing, the
             ' exception also skips the unit selection below and is shown.
             Dim Files As FileInfo() = dir.GetFiles("*.fluid")
@@ -151,7 +150,6 @@ Public Class FluidsDBForm
             ListBox2.Items.Clear()
             Dim dir As New DirectoryInfo(Application.StartupPath & "\UserDB\Fluids\")
             Dim file As FileInfo
-            Dim filestring As String = (Application.StartupPath & "\UserDB\Fluids\")
             Dim Files As FileInfo() = dir.GetFiles("*.fluid")
             For Each file In Files
                 ListBox2.Items.Add(file.Name)
@@ -186,7 +184,6 @@ SaveError:
                     ListBox2.Items.Clear()
                     Dim dir As New DirectoryInfo(Application.StartupPath & "\UserDB\Fluids\")
                     Dim file As FileInfo
-                    Dim filestring As String = (Application.StartupPath & "\UserDB\Fluids\")
                     Dim Files As FileInfo() = dir.GetFiles("*.fluid")
                     For Each file In Files
                         ListBox2.Items.Add(file.Name)

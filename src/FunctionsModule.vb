@@ -50,7 +50,7 @@ Module FunctionsModule
         For intRow = 0 To DataGridView.Rows.Count - 1
             textline = ""
             For intColumn = 0 To intLastPosColumn
-                textline += Replace(CType(DataGridView.Rows(intRow).Cells(intColumn).Value, String), delim, "", 1, -1, CompareMethod.Binary) & IIf(intColumn < intLastPosColumn, delim, "")
+                textline += Replace(DataGridView.Rows(intRow).Cells(intColumn).Value, delim, "", 1, -1, CompareMethod.Binary) & IIf(intColumn < intLastPosColumn, delim, "")
             Next intColumn
             sw.WriteLine(textline)
         Next intRow

@@ -12,7 +12,6 @@ Public Class GeometryUDForm
             Dim userdatabase As New DirectoryInfo(Application.StartupPath & "\UserDB\Geo\")
             Dim dbFILES As FileInfo
             Dim udFILES() As FileInfo
-            Dim Path_StartUp As String = Application.StartupPath & "\UserDB\Geo\"
             udFILES = userdatabase.GetFiles("*.geo")
             For Each dbFILES In udFILES
                 Me.ListBox2.Items.Add(dbFILES.Name)
@@ -33,7 +32,6 @@ Public Class GeometryUDForm
         Else
             Dim geofilepath As String
             geofilepath = Application.StartupPath & "\UserDB\Geo\"
-            Dim name As String = Nothing
             Dim ext As String = ".geo"
             Dim dbFILENAME As String = geofilepath + IDtxtFields.Text + ext
             ' Answering No leaves the existing file as it is. CreateText below truncates it.
@@ -68,7 +66,6 @@ Public Class GeometryUDForm
             Dim userdatabase As New DirectoryInfo(Application.StartupPath & "\UserDB\Geo\")
             Dim dbFILES As FileInfo
             Dim udFILES() As FileInfo
-            Dim Path_StartUp As String = Application.StartupPath & "\UserDB\Geo\"
             udFILES = userdatabase.GetFiles("*.geo")
             For Each dbFILES In udFILES
                 Me.ListBox2.Items.Add(dbFILES.Name)
@@ -85,14 +82,13 @@ SaveError:
             If Me.ListBox2.SelectedIndex = -1 Then
                 MsgBox("Please select a Tube ID to delete", MsgBoxStyle.Critical + MsgBoxStyle.OkOnly, "Error")
             Else
-                Dim selectedFile As String = CType(Me.ListBox2.SelectedItem, String)
+                Dim selectedFile As String = Me.ListBox2.SelectedItem
                 If MsgBox("Are you sure you want to delete the selected ID?", MsgBoxStyle.Question + MsgBoxStyle.YesNo) = MsgBoxResult.Yes Then
                     IO.File.Delete(Application.StartupPath & "\UserDB\Geo\" & selectedFile)
                     Me.ListBox2.Items.Clear()
                     Dim userdatabase As New DirectoryInfo(Application.StartupPath & "\UserDB\Geo\")
                     Dim dbFILES As FileInfo
                     Dim udFILES() As FileInfo
-                    Dim Path_StartUp As String = Application.StartupPath & "\UserDB\Geo\"
                     udFILES = userdatabase.GetFiles("*.geo")
                     For Each dbFILES In udFILES
                         Me.ListBox2.Items.Add(dbFILES.Name)
@@ -195,9 +191,8 @@ SaveError:
             Me.IDTextBox.Enabled = False
             Me.IDUnitLabel.Enabled = False
             If IsNumeric(ThicknessTextBox.Text) And IsNumeric(ODTextBox.Text) Then
-                T_thickness = CType(ThicknessTextBox.Text, Double)
-                T_Do = CType(ODTextBox.Text, Double)
-                T_Do = CType(ODTextBox.Text, Double)
+                T_thickness = ThicknessTextBox.Text
+                T_Do = ODTextBox.Text
                 ' Inner diameter is the outer diameter less two walls, for example OD 25 and
                 ' thickness 2 give 21.
                 T_Di = T_Do - 2 * T_thickness
@@ -219,7 +214,7 @@ SaveError:
             Me.PitchUnitLabel.Enabled = False
             Dim Dtube, Pt As Double
             If Not IsNumeric(ODTextBox.Text) Then Exit Sub
-            Dtube = CDbl(ODTextBox.Text)
+            Dtube = ODTextBox.Text
             ' The pitch is taken as 1.5 times the outer diameter, for example OD 20 gives 30. It
             ' is computed only when the box is ticked and is not refreshed if OD changes
             ' afterwards.
@@ -237,7 +232,7 @@ SaveError:
         'Load user database from file .geo which stores data in plain text (implementation of user database)
         Dim reader As StreamReader
         Dim startupPath As String = Application.StartupPath
-        Dim dbFILE As String = CType(Me.ListBox2.SelectedItem, String)
+        Dim dbFILE As String = Me.ListBox2.SelectedItem
         reader = IO.File.OpenText(startupPath & "\UserDB\Geo\" & dbFILE)
         ' Only the first record is read. Exit While stops after one pass, and an empty file leaves
         ' the form untouched.

@@ -49,7 +49,6 @@ Public Class LoadForm
                 Dim aryFi As IO.FileInfo()
                 Dim fi As IO.FileInfo
 
-                Dim strFilePath As String = Application.StartupPath & "\Saved_Cases\"
                 aryFi = di.GetFiles("*.hchex")
                 For Each fi In aryFi
                     projectsListBox.Items.Add(fi.Name)
@@ -99,7 +98,6 @@ Public Class LoadForm
         Dim aryFi As IO.FileInfo()
         Dim fi As IO.FileInfo
 
-        Dim strFilePath As String = Application.StartupPath & "\Saved_Cases\"
         ' Only .hchex files are listed, by name without path; the delete handler relies on this.
         aryFi = di.GetFiles("*.hchex")
         For Each fi In aryFi

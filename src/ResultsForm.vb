@@ -256,21 +256,13 @@ Public Class ResultsForm
 
         Dim g = e.Graphics
 
-        Dim gridWidth As Integer
-        Dim gridHeight As Integer
-
-        Dim cellFont As Font
         Dim sf As New StringFormat(StringFormatFlags.LineLimit)
         sf.LineAlignment = StringAlignment.Center
         sf.Trimming = StringTrimming.EllipsisCharacter
 
-        Dim columnWidth() As Integer
-        Dim columnHeight As Integer
-
         Dim table As DataGridView = DataGridView1
 
         Dim topMargin As Integer = e.MarginBounds.Top
-        Dim bottomMargin As Integer = e.MarginBounds.Bottom
         Dim leftMargin As Integer = e.MarginBounds.Left
         Dim allColumnsWidth As Integer
 

@@ -12,7 +12,6 @@ Public Class SoftwareMainForm
 
     Private Sub ShowNewForm(ByVal sender As Object, ByVal e As EventArgs) Handles NewToolStripMenuItem.Click, NewToolStripButton.Click
         Try
-            Dim bb = Me.MdiChildren.Length
             NewCase.CreateNewCase()
         Catch ex As Exception
         End Try
@@ -201,21 +200,19 @@ SaveError:
             ' shows no message.
             If File.Exists(Application.StartupPath & "\" & "settings.dat") Then
                 Dim objReader As StreamReader
-                Dim g As String = Application.StartupPath
-                Dim fileName, directory, title1, title2, title3, title4 As String
+                Dim directory As String
 
                 directory = Nothing
-                Dim dialog As String = "\settings.dat"
-                objReader = File.OpenText(g & "\" & dialog)
+                objReader = File.OpenText(Application.StartupPath & "\settings.dat")
 
                 ' Each pass reads the six lines SettingsForm writes (SI, US, DegreesC, path, 32-bit,
                 ' 64-bit), so directory ends up as the path line of the last block.
                 Do While objReader.Peek <> -1
-                    title1 = objReader.ReadLine()
-                    title2 = objReader.ReadLine()
-                    title3 = objReader.ReadLine()
+                    objReader.ReadLine()
+                    objReader.ReadLine()
+                    objReader.ReadLine()
                     directory = objReader.ReadLine()
-                    title4 = objReader.ReadLine()
+                    objReader.ReadLine()
                     objReader.ReadLine()
                 Loop
                 objReader.Close()
