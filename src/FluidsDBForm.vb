@@ -102,7 +102,7 @@ Public Class FluidsDBForm
         path = path_begin & IDtxtFields.Text & path_end
 
         If IDtxtFields.Text = Nothing Or IDtxtFields.Text = "" Then
-            MsgBox("Please enter a file name under ID", 16, "Error")
+            MsgBox("Please enter a file name under ID", MsgBoxStyle.Critical, "Error")
             Return
         Else
 
@@ -167,7 +167,7 @@ SaveError:
     Private Sub DeleteButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles DeleteButton.Click
         Try
             If ListBox2.SelectedIndex = -1 Then
-                MsgBox("Please select a Tube ID to delete", 16, "Error")
+                MsgBox("Please select a Tube ID to delete", MsgBoxStyle.Critical, "Error")
                 Return
             Else
                 Dim strSelectedRecord As String

@@ -196,7 +196,7 @@ SaveError:
                 ' Inner diameter is the outer diameter less two walls, for example OD 25 and
                 ' thickness 2 give 21.
                 T_Di = T_Do - 2 * T_thickness
-                Me.IDTextBox.Text = FormatMyNumber(T_Di, 4)
+                Me.IDTextBox.Text = FormatMyNumber(T_Di, N_decimal)
             End If
 
         Else
@@ -219,7 +219,7 @@ SaveError:
             ' is computed only when the box is ticked and is not refreshed if OD changes
             ' afterwards.
             Pt = 1.5 * Dtube
-            Me.PitchTextBox.Text = FormatMyNumber(Pt, 4)
+            Me.PitchTextBox.Text = FormatMyNumber(Pt, N_decimal)
         Else
             Me.PitchTextBox.Enabled = True
             Me.PitchUnitLabel.Enabled = True

@@ -21,7 +21,7 @@ Public Class SaveForm
     Private Sub SaveButton_Click(sender As Object, e As EventArgs) Handles SaveButton.Click
         Try
             If filenameTextBox.Text = "" Then
-                MsgBox("Please enter a file name under ID", 16, "Error")
+                MsgBox("Please enter a file name under ID", MsgBoxStyle.Critical, "Error")
                 Exit Sub
             End If
             Dim folder As String = PathTextBox.Text

@@ -41,9 +41,8 @@ LoadError:
 
     Private Sub CloseButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CloseButton.Click
         On Error Resume Next
-        ' OkCancel (1) plus AbortRetryIgnore (2) adds up to 3, the YesNoCancel style, so only Yes
-        ' deletes the cases and closes the window.
-        If MsgBox("Do you want to close this window and delete all cases in the list box?", MsgBoxStyle.OkCancel + MsgBoxStyle.AbortRetryIgnore + MsgBoxStyle.Question, "Cases List") = MsgBoxResult.Yes Then
+        ' Only Yes deletes the cases and closes the window.
+        If MsgBox("Do you want to close this window and delete all cases in the list box?", MsgBoxStyle.YesNoCancel + MsgBoxStyle.Question, "Cases List") = MsgBoxResult.Yes Then
             DeleteFilesInsideFolder(Application.StartupPath & "\Sims\")
             Close()
         End If
