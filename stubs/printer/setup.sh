@@ -9,7 +9,10 @@ if [ -n "$missing" ]; then
     apt-get update
     DEBIAN_FRONTEND=noninteractive apt-get install -y $missing
 fi
-pgrep -x cupsd >/dev/null || cupsd
-for i in 1 2 3 4 5 6 7 8 9 10; do lpstat -r >/dev/null 2>&1 && break; sleep 1; done
-lpadmin -p PDF -v cups-pdf:/ -E -P /usr/share/ppd/cups-pdf/CUPS-PDF_opt.ppd
+# A package's postinst may still be restarting CUPS: (re)start it until the queue is added.
+for i in $(seq 30); do
+    pgrep -x cupsd >/dev/null || cupsd
+    lpstat -r >/dev/null 2>&1 && lpadmin -p PDF -v cups-pdf:/ -E -P /usr/share/ppd/cups-pdf/CUPS-PDF_opt.ppd 2>/dev/null && break
+    sleep 1
+done
 lpadmin -d PDF
