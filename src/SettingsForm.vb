@@ -112,15 +112,16 @@ ReadError:
         Me.Close()
     End Sub
 
-    Private Sub SiRadioButton_CheckedChanged(sender As Object, e As EventArgs) Handles SiRadioButton.CheckedChanged
-        ' The unit flags follow the button that becomes checked.
+    Private Sub SiRadioButton_Click(sender As Object, e As EventArgs) Handles SiRadioButton.Click
+        ' The unit flags follow the button that the user picks; the checks made while the window
+        ' is built and loaded leave them as the open case set them.
         If SiRadioButton.Checked Then
             SIUnits = True
             USUnits = False
         End If
     End Sub
 
-    Private Sub UsRadioButton_CheckedChanged(sender As Object, e As EventArgs) Handles UsRadioButton.CheckedChanged
+    Private Sub UsRadioButton_Click(sender As Object, e As EventArgs) Handles UsRadioButton.Click
         If UsRadioButton.Checked Then
             SIUnits = False
             USUnits = True

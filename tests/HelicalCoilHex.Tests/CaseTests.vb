@@ -30,6 +30,13 @@ Public Class CaseTests
         Dim settings = Path.Combine(Application.StartupPath, "settings.dat")
         Try
             Ui.Run(Sub()
+                       ' Opening and closing the window leaves the US units that Example 2 set.
+                       HelicalCoilHex.SIUnits = False
+                       HelicalCoilHex.USUnits = True
+                       Ui.Click(Forms.SoftwareMainForm.SettingsButton)
+                       Ui.Click(Forms.SettingsForm.CloseButton)
+                       Assert.True(HelicalCoilHex.USUnits And Not HelicalCoilHex.SIUnits)
+
                        HelicalCoilHex.SIUnits = True
                        HelicalCoilHex.USUnits = False
                        HelicalCoilHex.DegreesC = True
@@ -51,7 +58,7 @@ Public Class CaseTests
                        Assert.Equal(own, Forms.SettingsForm.PathTextBox.Text)
 
                        ' Picking US units sets them, and they are saved without a Celsius line.
-                       Forms.SettingsForm.UsRadioButton.Checked = True
+                       Ui.Click(Forms.SettingsForm.UsRadioButton)
                        Assert.True(HelicalCoilHex.USUnits And Not HelicalCoilHex.SIUnits)
                        Ui.Click(Forms.SettingsForm.SaveButton)
                        Assert.Equal({"False", "True", "-"}, File.ReadAllLines(settings).Take(3))
